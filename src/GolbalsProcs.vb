@@ -38,7 +38,7 @@ Module GolbalsProcs
     'PROCEDURE D'OUVERTURE DE CONNEXION 
     Public Sub OuvrirConnexion()
         'définition de la chaine de connexion
-        strConnexion = "Data Source=sqlsrv.example;" & "Initial Catalog=dbFentelin;Integrated Security=true"
+        strConnexion = My.Settings.dbfentelinConnectionString
 
         Try
             Cn = New SqlClient.SqlConnection(strConnexion)

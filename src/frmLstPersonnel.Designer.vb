@@ -48,6 +48,7 @@ Partial Class frmLstPersonnel
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
         Me.BindingNavigatorImpJournal = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
+        Me.btnImporterExcel = New System.Windows.Forms.ToolStripButton()
         Me.dgvPersonnel = New System.Windows.Forms.DataGridView()
         Me.VuedockerpersonnelheuresBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DockerDataSet = New CytaTra.DockerDataSet()
@@ -82,7 +83,7 @@ Partial Class frmLstPersonnel
         Me.bnPersonnel.DeleteItem = Me.BindingNavigatorDeleteItem
         Me.bnPersonnel.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.bnPersonnel.ImageScalingSize = New System.Drawing.Size(30, 30)
-        Me.bnPersonnel.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.ToolStripSeparator1, Me.BindingNavigatorDeleteItem, Me.ToolStripSeparator2, Me.BindingNavigatorEnregistrer, Me.ToolStripSeparator6, Me.BindingNavigatorModifier, Me.ToolStripSeparator3, Me.BindingNavigatorAfficher, Me.ToolStripSeparator7, Me.BindingNavigatorRechercher, Me.ToolStripSeparator4, Me.BindingNavigatorImpJournal, Me.ToolStripSeparator5})
+        Me.bnPersonnel.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.ToolStripSeparator1, Me.BindingNavigatorDeleteItem, Me.ToolStripSeparator2, Me.BindingNavigatorEnregistrer, Me.ToolStripSeparator6, Me.BindingNavigatorModifier, Me.ToolStripSeparator3, Me.BindingNavigatorAfficher, Me.ToolStripSeparator7, Me.BindingNavigatorRechercher, Me.ToolStripSeparator4, Me.BindingNavigatorImpJournal, Me.ToolStripSeparator5, Me.btnImporterExcel})
         Me.bnPersonnel.Location = New System.Drawing.Point(0, 624)
         Me.bnPersonnel.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
         Me.bnPersonnel.MoveLastItem = Me.BindingNavigatorMoveLastItem
@@ -267,6 +268,12 @@ Partial Class frmLstPersonnel
         '
         Me.ToolStripSeparator5.Name = "ToolStripSeparator5"
         Me.ToolStripSeparator5.Size = New System.Drawing.Size(6, 37)
+        '
+        'btnImporterExcel
+        '
+        Me.btnImporterExcel.Name = "btnImporterExcel"
+        Me.btnImporterExcel.Text = "Importer dans Excel"
+        Me.btnImporterExcel.Visible = False
         '
         'dgvPersonnel
         '
@@ -459,6 +466,7 @@ Partial Class frmLstPersonnel
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents BindingNavigatorImpJournal As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnImporterExcel As System.Windows.Forms.ToolStripButton
     Friend WithEvents dgvPersonnel As System.Windows.Forms.DataGridView
     Friend WithEvents DockerDataSet As CytaTra.DockerDataSet
     Friend WithEvents VuedockerpersonnelheuresBindingSource As System.Windows.Forms.BindingSource
