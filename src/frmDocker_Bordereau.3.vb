@@ -203,6 +203,7 @@ Partial Public Class frmDocker_Bordereau
                 vpHrDebut = txtHreDebut.Text
                 vpHrFin = txtHreFin.Text
                 vpDteBordereau = dteBordereau.Value
+                vpFerie = (cbFerie.Text = "Oui")
 
                 frmDocker_BordereauDetail.ShowDialog()
 

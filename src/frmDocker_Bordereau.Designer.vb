@@ -1317,7 +1317,7 @@ Partial Class frmDocker_Bordereau
         'indSoir
         '
         Me.indSoir.AutoSize = True
-        Me.indSoir.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DockerBordereauBindingSource, "indMardi", True))
+        Me.indSoir.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DockerBordereauBindingSource, "indSoir", True))
         Me.indSoir.Enabled = False
         Me.indSoir.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.indSoir.Location = New System.Drawing.Point(44, 40)
@@ -1331,7 +1331,7 @@ Partial Class frmDocker_Bordereau
         'indMatin
         '
         Me.indMatin.AutoSize = True
-        Me.indMatin.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DockerBordereauBindingSource, "indLundi", True))
+        Me.indMatin.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DockerBordereauBindingSource, "indMatin", True))
         Me.indMatin.Enabled = False
         Me.indMatin.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.indMatin.Location = New System.Drawing.Point(35, 17)

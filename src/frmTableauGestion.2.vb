@@ -5,7 +5,7 @@ Partial Public Class frmTableauGestion
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub frmTableauGestion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmTableauGestion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.DeviseTableAdapter.Fill(Me.DbfentelinDataSet.Devise)
         Me.CaCaisseTableAdapter.Fill(Me.DbfentelinDataSet.caCaisse)
         ' Cursor.Current only holds until the message loop runs again. The wait cursor covers only
@@ -121,7 +121,7 @@ Partial Public Class frmTableauGestion
         System.Windows.Forms.Cursor.Current = Cursors.Default
     End Sub
 
-    Private Sub BindingNavigatorFermer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BindingNavigatorFermer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorFermer.Click
         Me.Close()
     End Sub
 
@@ -238,7 +238,7 @@ Partial Public Class frmTableauGestion
 
         ElseIf FiltreTypeTransitResume.Checked = True And FiltreAnneeResume.Checked = True Then
             'Type-Annee
-            Me.MatriceDossierTransitParTypeTableAdapter.FillByAnnee(Me.DbfentelinDataSet.MatriceDossierTransitParType, cbAnneeResume.SelectedValue)
+            Me.MatriceDossierTransitParTypeTableAdapter.FillByTypeAnnee(Me.DbfentelinDataSet.MatriceDossierTransitParType, cbTypeTransitResume.SelectedValue, cbAnneeResume.SelectedValue)
             Me.Matrice_Dossier_TransitTableAdapter.FillByTypeAnnee(Me.DbfentelinDataSet.Matrice_Dossier_Transit, cbTypeTransitResume.SelectedValue, cbAnneeResume.SelectedValue)
             Me.FactTransitTypeTableAdapter.FillByTypeDossierAnnee(Me.DbfentelinDataSet.FactTransitType, cbAnneeResume.SelectedValue, cbTypeTransitResume.SelectedValue)
 

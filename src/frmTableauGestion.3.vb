@@ -94,7 +94,7 @@ Partial Public Class frmTableauGestion
         frmDossiersTransit.ShowDialog()
     End Sub
 
-    Private Sub dgvDebours_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub dgvDebours_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvDebours.CellContentDoubleClick
         vpFiltreTypeDossier = dgvDebours.Rows(dgvDebours.CurrentCell.RowIndex).Cells(0).Value
         ' Year and month come from cells 2 and 3 of the clicked row, not from the filter combos,
         ' so this ignores the checkbox state.
@@ -203,9 +203,9 @@ Partial Public Class frmTableauGestion
         frmDossiersTransport.ShowDialog()
     End Sub
 
-    Private Sub dgvFactures_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs)
-        ' Cell 1 holds the invoice number. Cell 0 is not used here.
-        vpNofacture = dgvFactures.Rows(dgvFactures.CurrentCell.RowIndex).Cells(1).Value
+    Private Sub dgvFactures_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvFactures.CellContentDoubleClick
+        ' The grid shows no invoice number column: it is read from the bound Vue_Facture row.
+        vpNofacture = dgvFactures.Rows(dgvFactures.CurrentCell.RowIndex).DataBoundItem("IDFacture")
         frmAffFacture.ShowDialog()
     End Sub
 

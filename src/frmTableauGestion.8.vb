@@ -73,8 +73,8 @@ Partial Public Class frmTableauGestion
                     taMaj.FillByPeriodeClient(dsImpression.vue_DossiersClients, dteDeb.ToShortDateString, dteFin.ToShortDateString, cbClient.SelectedValue)
                 Else
                     'traiter par période, client et statutDossier
-                    taMaj.FillByPeriodeClientStatut(dsImpression.vue_DossiersClients, dteDeb.ToShortDateString, dteFin.ToShortDateString, cbStatutDossier.SelectedValue,
-                                                    cbClient.SelectedValue)
+                    taMaj.FillByPeriodeClientStatut(dsImpression.vue_DossiersClients, dteDeb.ToShortDateString, dteFin.ToShortDateString, cbClient.SelectedValue,
+                                                    cbStatutDossier.SelectedValue)
                 End If
             Else
                 If cbStatutDossier.SelectedValue = 0 Then
