@@ -435,7 +435,7 @@ CREATE TABLE docker_Personnel (
     Sexe VARCHAR(1) NULL,
     EmpPermanent CHAR(3) NULL,
     Remarques TEXT NULL,
-    dteEmb VARCHAR(50) NULL,
+    dteEmb DATETIME(3) NULL,
     Taux VARCHAR(50) NULL
 );
 

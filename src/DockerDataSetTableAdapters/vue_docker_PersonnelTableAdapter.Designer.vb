@@ -140,7 +140,7 @@ Namespace DockerDataSetTableAdapters
             tableMapping.ColumnMappings.Add("EmpPermanent", "EmpPermanent")
             tableMapping.ColumnMappings.Add("Remarques", "Remarques")
             tableMapping.ColumnMappings.Add("TAUX", "TAUX")
-            tableMapping.ColumnMappings.Add("dteEmb", "dteEmb1")
+            tableMapping.ColumnMappings.Add("dteEmb", "dteEmb")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
