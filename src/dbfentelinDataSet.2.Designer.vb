@@ -520,4 +520,816 @@ Partial Public Class dbfentelinDataSet
         Me.relationFK_DossierTransit_TypeDossierTransit = Me.Relations("FK_DossierTransit_TypeDossierTransit")
     End Sub
     
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitClass()
+        Me.DataSetName = "dbfentelinDataSet"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/dbfentelinDataSet.xsd"
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tablevue_Dossier_Statut = New vue_Dossier_StatutDataTable()
+        MyBase.Tables.Add(Me.tablevue_Dossier_Statut)
+        Me.tableTypeDossierTransit = New TypeDossierTransitDataTable()
+        MyBase.Tables.Add(Me.tableTypeDossierTransit)
+        Me.tablevue_DossierTransit_Annees = New vue_DossierTransit_AnneesDataTable()
+        MyBase.Tables.Add(Me.tablevue_DossierTransit_Annees)
+        Me.tablevue_matrice_dossier_transport = New vue_matrice_dossier_transportDataTable()
+        MyBase.Tables.Add(Me.tablevue_matrice_dossier_transport)
+        Me.tableMatriceDossierTransportParType = New MatriceDossierTransportParTypeDataTable()
+        MyBase.Tables.Add(Me.tableMatriceDossierTransportParType)
+        Me.tableMatriceDossierTransitParType = New MatriceDossierTransitParTypeDataTable()
+        MyBase.Tables.Add(Me.tableMatriceDossierTransitParType)
+        Me.tableMatrice_Dossier_Transit = New Matrice_Dossier_TransitDataTable()
+        MyBase.Tables.Add(Me.tableMatrice_Dossier_Transit)
+        Me.tableFactTransportType = New FactTransportTypeDataTable()
+        MyBase.Tables.Add(Me.tableFactTransportType)
+        Me.tableFactTransitType = New FactTransitTypeDataTable()
+        MyBase.Tables.Add(Me.tableFactTransitType)
+        Me.tablePiece_Caisse = New Piece_CaisseDataTable()
+        MyBase.Tables.Add(Me.tablePiece_Caisse)
+        Me.tableDossier_Debours_Annees = New Dossier_Debours_AnneesDataTable()
+        MyBase.Tables.Add(Me.tableDossier_Debours_Annees)
+        Me.tableTypePieceCaisse = New TypePieceCaisseDataTable()
+        MyBase.Tables.Add(Me.tableTypePieceCaisse)
+        Me.tabletblMois = New tblMoisDataTable()
+        MyBase.Tables.Add(Me.tabletblMois)
+        Me.tableTypeDossierTransport = New TypeDossierTransportDataTable()
+        MyBase.Tables.Add(Me.tableTypeDossierTransport)
+        Me.tablevueDossierTransit = New vueDossierTransitDataTable()
+        MyBase.Tables.Add(Me.tablevueDossierTransit)
+        Me.tableVue_lstDossier_Debours = New Vue_lstDossier_DeboursDataTable()
+        MyBase.Tables.Add(Me.tableVue_lstDossier_Debours)
+        Me.tableFacture = New FactureDataTable()
+        MyBase.Tables.Add(Me.tableFacture)
+        Me.tableVue_DossierTransit = New Vue_DossierTransitDataTable()
+        MyBase.Tables.Add(Me.tableVue_DossierTransit)
+        Me.tableVue_lstDossierTransit_Marchandise = New Vue_lstDossierTransit_MarchandiseDataTable()
+        MyBase.Tables.Add(Me.tableVue_lstDossierTransit_Marchandise)
+        Me.tableVue_lstDossierTransit_Prestation = New Vue_lstDossierTransit_PrestationDataTable()
+        MyBase.Tables.Add(Me.tableVue_lstDossierTransit_Prestation)
+        Me.tableVue_lstDossierTransit_Facture = New Vue_lstDossierTransit_FactureDataTable()
+        MyBase.Tables.Add(Me.tableVue_lstDossierTransit_Facture)
+        Me.tableMatrice_Dossier_Transport = New Matrice_Dossier_TransportDataTable()
+        MyBase.Tables.Add(Me.tableMatrice_Dossier_Transport)
+        Me.tableDossierTransport_Statut = New DossierTransport_StatutDataTable()
+        MyBase.Tables.Add(Me.tableDossierTransport_Statut)
+        Me.tablevue_DossierTransport_Annees = New vue_DossierTransport_AnneesDataTable()
+        MyBase.Tables.Add(Me.tablevue_DossierTransport_Annees)
+        Me.tableStatutDossierTransit = New StatutDossierTransitDataTable()
+        MyBase.Tables.Add(Me.tableStatutDossierTransit)
+        Me.tableClient = New ClientDataTable()
+        MyBase.Tables.Add(Me.tableClient)
+        Me.tableVue_Facture = New Vue_FactureDataTable()
+        MyBase.Tables.Add(Me.tableVue_Facture)
+        Me.tablevueDossierTransport = New vueDossierTransportDataTable()
+        MyBase.Tables.Add(Me.tablevueDossierTransport)
+        Me.tableVue_Facture_Detail = New Vue_Facture_DetailDataTable()
+        MyBase.Tables.Add(Me.tableVue_Facture_Detail)
+        Me.tableAlerteDosTransit = New AlerteDosTransitDataTable()
+        MyBase.Tables.Add(Me.tableAlerteDosTransit)
+        Me.tableAlerteDosTransport = New AlerteDosTransportDataTable()
+        MyBase.Tables.Add(Me.tableAlerteDosTransport)
+        Me.tableAlerteDosTransitStatut = New AlerteDosTransitStatutDataTable()
+        MyBase.Tables.Add(Me.tableAlerteDosTransitStatut)
+        Me.tableAlerteDosTransitNonFactures = New AlerteDosTransitNonFacturesDataTable()
+        MyBase.Tables.Add(Me.tableAlerteDosTransitNonFactures)
+        Me.tableParametre_sys = New Parametre_sysDataTable()
+        MyBase.Tables.Add(Me.tableParametre_sys)
+        Me.tableAlerteDosTransportStatut = New AlerteDosTransportStatutDataTable()
+        MyBase.Tables.Add(Me.tableAlerteDosTransportStatut)
+        Me.tableDossierConsManu = New DossierConsManuDataTable()
+        MyBase.Tables.Add(Me.tableDossierConsManu)
+        Me.tablevueDossierConsManu = New vueDossierConsManuDataTable()
+        MyBase.Tables.Add(Me.tablevueDossierConsManu)
+        Me.tableTypeDossierConsManu = New TypeDossierConsManuDataTable()
+        MyBase.Tables.Add(Me.tableTypeDossierConsManu)
+        Me.tableStatutDossierTransport = New StatutDossierTransportDataTable()
+        MyBase.Tables.Add(Me.tableStatutDossierTransport)
+        Me.tableStatutFacture = New StatutFactureDataTable()
+        MyBase.Tables.Add(Me.tableStatutFacture)
+        Me.tableTypeFacture = New TypeFactureDataTable()
+        MyBase.Tables.Add(Me.tableTypeFacture)
+        Me.tableAlerteDosTransportNonFactures = New AlerteDosTransportNonFacturesDataTable()
+        MyBase.Tables.Add(Me.tableAlerteDosTransportNonFactures)
+        Me.tablevue_DossiersClients = New vue_DossiersClientsDataTable()
+        MyBase.Tables.Add(Me.tablevue_DossiersClients)
+        Me.tablevue_Clients = New vue_ClientsDataTable()
+        MyBase.Tables.Add(Me.tablevue_Clients)
+        Me.tablevue_Activites = New vue_ActivitesDataTable()
+        MyBase.Tables.Add(Me.tablevue_Activites)
+        Me.tablevue_StatutsDossiers = New vue_StatutsDossiersDataTable()
+        MyBase.Tables.Add(Me.tablevue_StatutsDossiers)
+        Me.tablevue_TypesFactures = New vue_TypesFacturesDataTable()
+        MyBase.Tables.Add(Me.tablevue_TypesFactures)
+        Me.tablevue_StatutsFactures = New vue_StatutsFacturesDataTable()
+        MyBase.Tables.Add(Me.tablevue_StatutsFactures)
+        Me.tablevue_FacturesClients = New vue_FacturesClientsDataTable()
+        MyBase.Tables.Add(Me.tablevue_FacturesClients)
+        Me.tablevue_MatriceMntFacture = New vue_MatriceMntFactureDataTable()
+        MyBase.Tables.Add(Me.tablevue_MatriceMntFacture)
+        Me.tablecaVue_CaisseJournalTrans = New caVue_CaisseJournalTransDataTable()
+        MyBase.Tables.Add(Me.tablecaVue_CaisseJournalTrans)
+        Me.tablecaCaisse = New caCaisseDataTable()
+        MyBase.Tables.Add(Me.tablecaCaisse)
+        Me.tableDevise = New DeviseDataTable()
+        MyBase.Tables.Add(Me.tableDevise)
+        Me.relationFK_DossierTransit_TypeDossierTransit = New Global.System.Data.DataRelation("FK_DossierTransit_TypeDossierTransit", New Global.System.Data.DataColumn() {Me.tableTypeDossierTransit.idTypeColumn}, New Global.System.Data.DataColumn() {Me.tableMatrice_Dossier_Transit.idTypeColumn}, false)
+        Me.Relations.Add(Me.relationFK_DossierTransit_TypeDossierTransit)
+    End Sub
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializevue_Dossier_Statut() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeTypeDossierTransit() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializevue_DossierTransit_Annees() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializevue_matrice_dossier_transport() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeMatriceDossierTransportParType() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeMatriceDossierTransitParType() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeMatrice_Dossier_Transit() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeFactTransportType() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeFactTransitType() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializePiece_Caisse() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeDossier_Debours_Annees() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeTypePieceCaisse() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializetblMois() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeTypeDossierTransport() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializevueDossierTransit() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeVue_lstDossier_Debours() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeFacture() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeVue_DossierTransit() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeVue_lstDossierTransit_Marchandise() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeVue_lstDossierTransit_Prestation() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeVue_lstDossierTransit_Facture() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeMatrice_Dossier_Transport() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeDossierTransport_Statut() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializevue_DossierTransport_Annees() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeStatutDossierTransit() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeClient() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeVue_Facture() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializevueDossierTransport() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeVue_Facture_Detail() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeAlerteDosTransit() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeAlerteDosTransport() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeAlerteDosTransitStatut() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeAlerteDosTransitNonFactures() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeParametre_sys() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeAlerteDosTransportStatut() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeDossierConsManu() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializevueDossierConsManu() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeTypeDossierConsManu() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeStatutDossierTransport() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeStatutFacture() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeTypeFacture() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeAlerteDosTransportNonFactures() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializevue_DossiersClients() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializevue_Clients() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializevue_Activites() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializevue_StatutsDossiers() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializevue_TypesFactures() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializevue_StatutsFactures() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializevue_FacturesClients() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializevue_MatriceMntFacture() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializecaVue_CaisseJournalTrans() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializecaCaisse() As Boolean
+        Return false
+    End Function
+    
+    '''<summary>
+    '''Gets a value indicating whether the Tables property should be persisted.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeDevise() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As dbfentelinDataSet = New dbfentelinDataSet()
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Try 
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+                        
+                        Do While ((s1.Position <> s1.Length)  _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+                            
+                            
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+                    
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub vue_Dossier_StatutRowChangeEventHandler(ByVal sender As Object, ByVal e As vue_Dossier_StatutRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub TypeDossierTransitRowChangeEventHandler(ByVal sender As Object, ByVal e As TypeDossierTransitRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub vue_DossierTransit_AnneesRowChangeEventHandler(ByVal sender As Object, ByVal e As vue_DossierTransit_AnneesRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub vue_matrice_dossier_transportRowChangeEventHandler(ByVal sender As Object, ByVal e As vue_matrice_dossier_transportRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub MatriceDossierTransportParTypeRowChangeEventHandler(ByVal sender As Object, ByVal e As MatriceDossierTransportParTypeRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub MatriceDossierTransitParTypeRowChangeEventHandler(ByVal sender As Object, ByVal e As MatriceDossierTransitParTypeRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Matrice_Dossier_TransitRowChangeEventHandler(ByVal sender As Object, ByVal e As Matrice_Dossier_TransitRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub FactTransportTypeRowChangeEventHandler(ByVal sender As Object, ByVal e As FactTransportTypeRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub FactTransitTypeRowChangeEventHandler(ByVal sender As Object, ByVal e As FactTransitTypeRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Piece_CaisseRowChangeEventHandler(ByVal sender As Object, ByVal e As Piece_CaisseRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Dossier_Debours_AnneesRowChangeEventHandler(ByVal sender As Object, ByVal e As Dossier_Debours_AnneesRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub TypePieceCaisseRowChangeEventHandler(ByVal sender As Object, ByVal e As TypePieceCaisseRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub tblMoisRowChangeEventHandler(ByVal sender As Object, ByVal e As tblMoisRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub TypeDossierTransportRowChangeEventHandler(ByVal sender As Object, ByVal e As TypeDossierTransportRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub vueDossierTransitRowChangeEventHandler(ByVal sender As Object, ByVal e As vueDossierTransitRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Vue_lstDossier_DeboursRowChangeEventHandler(ByVal sender As Object, ByVal e As Vue_lstDossier_DeboursRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub FactureRowChangeEventHandler(ByVal sender As Object, ByVal e As FactureRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Vue_DossierTransitRowChangeEventHandler(ByVal sender As Object, ByVal e As Vue_DossierTransitRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Vue_lstDossierTransit_MarchandiseRowChangeEventHandler(ByVal sender As Object, ByVal e As Vue_lstDossierTransit_MarchandiseRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Vue_lstDossierTransit_PrestationRowChangeEventHandler(ByVal sender As Object, ByVal e As Vue_lstDossierTransit_PrestationRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Vue_lstDossierTransit_FactureRowChangeEventHandler(ByVal sender As Object, ByVal e As Vue_lstDossierTransit_FactureRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Matrice_Dossier_TransportRowChangeEventHandler(ByVal sender As Object, ByVal e As Matrice_Dossier_TransportRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub DossierTransport_StatutRowChangeEventHandler(ByVal sender As Object, ByVal e As DossierTransport_StatutRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub vue_DossierTransport_AnneesRowChangeEventHandler(ByVal sender As Object, ByVal e As vue_DossierTransport_AnneesRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub StatutDossierTransitRowChangeEventHandler(ByVal sender As Object, ByVal e As StatutDossierTransitRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub ClientRowChangeEventHandler(ByVal sender As Object, ByVal e As ClientRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Vue_FactureRowChangeEventHandler(ByVal sender As Object, ByVal e As Vue_FactureRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub vueDossierTransportRowChangeEventHandler(ByVal sender As Object, ByVal e As vueDossierTransportRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Vue_Facture_DetailRowChangeEventHandler(ByVal sender As Object, ByVal e As Vue_Facture_DetailRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub AlerteDosTransitRowChangeEventHandler(ByVal sender As Object, ByVal e As AlerteDosTransitRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub AlerteDosTransportRowChangeEventHandler(ByVal sender As Object, ByVal e As AlerteDosTransportRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub AlerteDosTransitStatutRowChangeEventHandler(ByVal sender As Object, ByVal e As AlerteDosTransitStatutRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub AlerteDosTransitNonFacturesRowChangeEventHandler(ByVal sender As Object, ByVal e As AlerteDosTransitNonFacturesRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Parametre_sysRowChangeEventHandler(ByVal sender As Object, ByVal e As Parametre_sysRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub AlerteDosTransportStatutRowChangeEventHandler(ByVal sender As Object, ByVal e As AlerteDosTransportStatutRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub DossierConsManuRowChangeEventHandler(ByVal sender As Object, ByVal e As DossierConsManuRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub vueDossierConsManuRowChangeEventHandler(ByVal sender As Object, ByVal e As vueDossierConsManuRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub TypeDossierConsManuRowChangeEventHandler(ByVal sender As Object, ByVal e As TypeDossierConsManuRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub StatutDossierTransportRowChangeEventHandler(ByVal sender As Object, ByVal e As StatutDossierTransportRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub StatutFactureRowChangeEventHandler(ByVal sender As Object, ByVal e As StatutFactureRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub TypeFactureRowChangeEventHandler(ByVal sender As Object, ByVal e As TypeFactureRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub AlerteDosTransportNonFacturesRowChangeEventHandler(ByVal sender As Object, ByVal e As AlerteDosTransportNonFacturesRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub vue_DossiersClientsRowChangeEventHandler(ByVal sender As Object, ByVal e As vue_DossiersClientsRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub vue_ClientsRowChangeEventHandler(ByVal sender As Object, ByVal e As vue_ClientsRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub vue_ActivitesRowChangeEventHandler(ByVal sender As Object, ByVal e As vue_ActivitesRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub vue_StatutsDossiersRowChangeEventHandler(ByVal sender As Object, ByVal e As vue_StatutsDossiersRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub vue_TypesFacturesRowChangeEventHandler(ByVal sender As Object, ByVal e As vue_TypesFacturesRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub vue_StatutsFacturesRowChangeEventHandler(ByVal sender As Object, ByVal e As vue_StatutsFacturesRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub vue_FacturesClientsRowChangeEventHandler(ByVal sender As Object, ByVal e As vue_FacturesClientsRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub vue_MatriceMntFactureRowChangeEventHandler(ByVal sender As Object, ByVal e As vue_MatriceMntFactureRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub caVue_CaisseJournalTransRowChangeEventHandler(ByVal sender As Object, ByVal e As caVue_CaisseJournalTransRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub caCaisseRowChangeEventHandler(ByVal sender As Object, ByVal e As caCaisseRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub DeviseRowChangeEventHandler(ByVal sender As Object, ByVal e As DeviseRowChangeEvent)
+    
 End Class
