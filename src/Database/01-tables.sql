@@ -5,7 +5,6 @@
 -- Money -> DECIMAL(19,4), Real -> FLOAT, Bit -> BOOLEAN, DateTime -> DATETIME(3), Int -> INT.
 -- Files of this folder are loaded in name order into the current database.
 
-ALTER DATABASE CHARACTER SET utf8mb4 COLLATE utf8mb4_uca1400_as_ci;
 
 -- ---------------------------------------------------------------- users, groups, menus, settings
 CREATE TABLE admGroupe (

@@ -5,6 +5,15 @@ Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
+' Base of the tests: under the test host Mono reads the program's settings from no config file, so
+' the connection string of this assembly's App.config (the program's own) is handed to My.Settings.
+Public MustInherit Class ProgramTest
+    Shared Sub New()
+        Dim section = CType(Configuration.ConfigurationManager.GetSection("applicationSettings/CytaTra.My.MySettings"), Configuration.ClientSettingsSection)
+        CytaTra.My.MySettings.Default("dbfentelinConnectionString") = section.Settings.Get("dbfentelinConnectionString").Value.ValueXml.InnerText
+    End Sub
+End Class
+
 Public Module Ui
     ' Runs the action; each window that opens meanwhile is passed once to answer.
     Public Sub Answering(answer As Action(Of Form), action As Action)
