@@ -35,15 +35,15 @@ Partial Class frmTableauGestion
         CType(Me.VuelstDossierTransitFactureBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'TblMoisBindingSource
-        '
-        Me.TblMoisBindingSource.DataMember = "tblMois"
-        Me.TblMoisBindingSource.DataSource = Me.DbfentelinDataSetBindingSource
-        '
         'DbfentelinDataSetBindingSource
         '
         Me.DbfentelinDataSetBindingSource.DataSource = Me.DbfentelinDataSet
         Me.DbfentelinDataSetBindingSource.Position = 0
+        '
+        'TblMoisBindingSource
+        '
+        Me.TblMoisBindingSource.DataMember = "tblMois"
+        Me.TblMoisBindingSource.DataSource = Me.DbfentelinDataSetBindingSource
         '
         'DbfentelinDataSet
         '

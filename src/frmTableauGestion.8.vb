@@ -129,11 +129,19 @@ Partial Public Class frmTableauGestion
             Me.Vue_TypesFacturesTableAdapter.Fill(Me.DbfentelinDataSet.vue_TypesFactures)
             Me.Vue_StatutsDossiersTableAdapter.Fill(Me.DbfentelinDataSet.vue_StatutsDossiers)
             Me.Vue_ActivitesTableAdapter.Fill(Me.DbfentelinDataSet.vue_Activites)
+            ' Each list starts on its first row, "Non sélectionné" (Mono leaves a refilled list unselected).
+            For Each cb As ComboBox In {cbClient, cbTypeDossier, cbStatutDossier, cbTypeFacture, cbStatutFacture}
+                cb.SelectedIndex = 0
+            Next
 
             ' The client code box gets the focus and is emptied, ready for typing.
             txtCodeClient.Focus()
             txtCodeClient.Text = ""
 
+        ElseIf tcTBG.SelectedTab.Name = "tpFacturation" Then
+            ' Les listes de sélection des factures (cbFactType, cbFactStatut)
+            Me.TypeFactureTableAdapter.Fill(Me.DbfentelinDataSet.TypeFacture)
+            Me.StatutFactureTableAdapter.Fill(Me.DbfentelinDataSet.StatutFacture)
         End If
     End Sub
 

@@ -632,7 +632,6 @@ Partial Class frmTableauGestion
         Me.ContrConf = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ContrFin = New System.Windows.Forms.DataGridViewTextBoxColumn()
         CType(Me.TblMoisBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DbfentelinDataSetBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DbfentelinDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DossierDeboursAnneesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FactTransportTypeBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()

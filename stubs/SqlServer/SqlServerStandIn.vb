@@ -277,7 +277,8 @@ Namespace SqlServerStandIn
         ''' <summary>COLMETADATA and ROW tokens of the reader's current result set; returns the row count.</summary>
         Private Shared Function SendRows(rd As DbDataReader, w As TdsWriter) As Long
             Dim schema = rd.GetColumnSchema()
-            Dim cols = schema.Select(Function(c) TdsColumn.FromSchema(c.ColumnName, c.DataType, c.ColumnSize, c.NumericPrecision, c.NumericScale)).ToList()
+            ' SQL Server gives an expression without an alias (COUNT(*)) no name; MariaDB names it by its text.
+            Dim cols = schema.Select(Function(c) TdsColumn.FromSchema(If(String.IsNullOrEmpty(c.BaseColumnName) AndAlso c.ColumnName.Contains("("), "", c.ColumnName), c.DataType, c.ColumnSize, c.NumericPrecision, c.NumericScale)).ToList()
             w.U8(&H81) : w.U16(cols.Count)
             For Each c In cols : c.WriteMeta(w) : Next
             Dim n = 0L
