@@ -270,6 +270,8 @@ Partial Public Class frmTableauGestion
         ' This empties every box, but it also resets the invoice filter checkboxes and combos to
         ' their initial state.
         Me.Controls.Clear()
+        ' A new binding context, so that the rebuilt lists and grids bind to their new sources.
+        Me.BindingContext = Nothing
         InitializeComponent()
         frmTableauGestion_Load(Nothing, Nothing)
 
