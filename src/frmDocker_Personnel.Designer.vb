@@ -587,7 +587,6 @@ Partial Class frmDocker_Personnel
         '
         Me.dteEmb.Checked = False
         Me.dteEmb.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DockerPersonnelBindingSource, "dteEmb", True))
-        Me.dteEmb.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DockerPersonnelBindingSource, "dteEmb", True))
         Me.dteEmb.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dteEmb.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.dteEmb.Location = New System.Drawing.Point(138, 132)

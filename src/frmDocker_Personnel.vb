@@ -11,14 +11,30 @@ Public Class frmDocker_Personnel
         Cursor.Current = Cursors.Default
     End Sub
 
+    ' Ajouter shows the row it adds, so that what is typed next fills the new worker; Sexe and
+    ' Permanent start blank, so that any of their items can be picked.
+    Private Sub DockerPersonnelBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles DockerPersonnelBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(DockerPersonnelBindingSource(e.NewIndex), DataRowView).IsNew Then
+            DockerPersonnelBindingSource.Position = e.NewIndex
+            cbSexe.SelectedIndex = -1
+            cbPermanent.SelectedIndex = -1
+        End If
+    End Sub
+
     Private Sub BindingNavigatorEnregistrer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorEnregistrer.Click
         If txtMatricule.Text = "" Then
             MsgBox("Le numéro de matricule est obligatoire.", MsgBoxStyle.Information, "Sauvegarder")
             Exit Sub
         End If
         ' Validate and EndEdit push the edit still pending in the bound controls into the row;
-        ' without them Update would miss the last change.
+        ' without them Update would miss the last change. Mono's Validate does not, so the field
+        ' being typed in writes its value itself.
         Me.Validate()
+        If Me.ActiveControl IsNot Nothing Then
+            For Each b As Binding In Me.ActiveControl.DataBindings
+                b.WriteValue()
+            Next
+        End If
         Me.DockerPersonnelBindingSource.EndEdit()
         Me.Docker_PersonnelTableAdapter.Update(Me.DockerDataSet.docker_Personnel)
         MsgBox("Enregistrement fait avec succès", MsgBoxStyle.Exclamation)
