@@ -159,6 +159,8 @@ Public Class frmImpEtatSalaire
     Private Sub frmImpEtatSalaire_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The ship list is loaded into the bound table before the combo is shown.
         Me.NaviresTableAdapter.Fill(Me.DockerDataSet.navires)
+        ' The combo shows the list's current ship: select it, so that its idNav is the one printed.
+        cbNavire.SelectedIndex = NaviresBindingSource.Position
 
         ' The default period runs from one month back to today; from the 31st, DateAdd lands on
         ' the last day of a shorter previous month.

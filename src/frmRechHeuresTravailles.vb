@@ -69,6 +69,8 @@ Public Class frmRechHeuresTravailles
 
         Me.NaviresTableAdapter.Fill(Me.DockerDataSet.navires)
         cbNavire.SelectedValue = 0
+        ' No ship has idNav 0, so none is selected: the box is left empty too.
+        cbNavire.Text = ""
 
         ' The default period is one month back to today, for example 15 March back to 15 February.
         ' From 31 March it goes back to the last day of February.
