@@ -1,4 +1,5 @@
-' Issue 4: every query of both DataSets' TableAdapters runs on the database through the stand-in.
+' Issue 4: every query of both DataSets' TableAdapters runs on the database through the stand-in
+' without a database error.
 Imports System.Reflection
 
 Public Class DatabaseTests
@@ -25,7 +26,7 @@ Public Class DatabaseTests
                 Try
                     m.Invoke(adapter, args)
                     calls += 1
-                Catch ex As TargetInvocationException
+                Catch ex As TargetInvocationException When TypeOf ex.InnerException Is Data.SqlClient.SqlException
                     failures.Add(adapterType.Name & "." & m.Name & ": " & ex.InnerException.Message)
                 End Try
             Next
