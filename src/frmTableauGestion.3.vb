@@ -100,6 +100,8 @@ Partial Public Class frmTableauGestion
         ' so this ignores the checkbox state.
         vpFiltreAnnee = dgvDebours.Rows(dgvDebours.CurrentCell.RowIndex).Cells(2).Value
         vpFiltreMois = dgvDebours.Rows(dgvDebours.CurrentCell.RowIndex).Cells(3).Value
+        ' No file number: one left by a dossier's drill-down would override type and month.
+        vpFiltreNoDossier = ""
 
         frmLstDebours.ShowDialog()
     End Sub

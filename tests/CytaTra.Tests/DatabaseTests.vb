@@ -26,8 +26,8 @@ Public Class DatabaseTests
                 Try
                     m.Invoke(adapter, args)
                     calls += 1
-                Catch ex As TargetInvocationException When TypeOf ex.InnerException Is Data.SqlClient.SqlException
-                    failures.Add(adapterType.Name & "." & m.Name & ": " & ex.InnerException.Message)
+                Catch ex As TargetInvocationException
+                    If TypeOf ex.InnerException Is Data.SqlClient.SqlException Then failures.Add(adapterType.Name & "." & m.Name & ": " & ex.InnerException.Message)
                 End Try
             Next
         Next
