@@ -257,6 +257,7 @@ Partial Public Class frmDocker_Bordereau
             End If
 
             Me.Validate()
+            EcrireEntete()
 
             ' The slip header is saved before its teams and details, so the child rows are written
             ' after the slip they refer to. Details live in DockerDataSet1, apart from the header
@@ -368,6 +369,7 @@ Partial Public Class frmDocker_Bordereau
             IndMatinSoir()
 
             Me.Validate()
+            EcrireEntete()
 
             Me.DockerBordereauBindingSource.EndEdit()
             Me.Docker_BordereauTableAdapter.Update(Me.DockerDataSet.docker_Bordereau)
@@ -385,6 +387,20 @@ Partial Public Class frmDocker_Bordereau
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Writes every header field into the slip row, also those set by code that the user never
+    ''' left (ship, weekday, morning/evening), which ending the edit alone does not take. A field
+    ''' that does not convert (a blank bonus) keeps the row's value.
+    ''' </summary>
+    Private Sub EcrireEntete()
+        For Each b As Binding In Me.DockerBordereauBindingSource.CurrencyManager.Bindings
+            Try
+                b.WriteValue()
+            Catch ex As Exception
+            End Try
+        Next
+    End Sub
+
     Private Sub ToolStripButton16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton16.Click
         EnregistrerBordereau()
 
@@ -397,8 +413,8 @@ Partial Public Class frmDocker_Bordereau
 
     ''' <summary>
     ''' The first two characters of the start time are read as the hour. An hour below 20 sets the
-    ''' morning flag to "Oui", otherwise "Non". For example, "07:30" gives 7, so "Oui", and "21:00"
-    ''' gives "Non". A text shorter than two characters, or one that is not numeric, leaves the flag
+    ''' morning flag to "Oui", otherwise "Non", and ticks Matin or Soir to match. For example,
+    ''' "07:30" gives 7, so "Oui", and "21:00" gives "Non". A text shorter than two characters, or one that is not numeric, leaves the flag
     ''' unchanged.
     ''' </summary>
     Private Sub IndMatinSoir()
@@ -416,6 +432,8 @@ Partial Public Class frmDocker_Bordereau
                 Else
                     cbMatin.Text = "Non"
                 End If
+                indMatin.Checked = (numHr < 20)
+                indSoir.Checked = Not indMatin.Checked
             End If
         End If
     End Sub
@@ -546,9 +564,11 @@ Partial Public Class frmDocker_Bordereau
         ColorerChampsObligatoires(Me)
         ' Clearing DeleteItem detaches the navigators' built-in delete, which would remove only
         ' the current row. The delete buttons then run only the handlers here, which clear the
-        ' team and detail rows in the database first.
+        ' team and detail rows in the database first. The worker line is added by its dialog
+        ' alone, so the built-in AddNew, which left a blank line after it, is detached too.
         bnBordereau.DeleteItem = Nothing
         bnPersonnel.DeleteItem = Nothing
+        bnPersonnel.AddNewItem = Nothing
         bnEquipe.DeleteItem = Nothing
 
     End Sub

@@ -5,7 +5,7 @@
 -- Hours a worker logged on the slips dated p_Date + p_JourOffset days whose Matin flag is
 -- p_Matin ('Oui'/'Non'). p_Date arrives as a dd/mm/yyyy string, possibly followed by a time.
 CREATE OR REPLACE FUNCTION DockerSommeHeures(p_Matricule VARCHAR(50), p_Date VARCHAR(30), p_JourOffset INT, p_Matin VARCHAR(3))
-RETURNS DECIMAL(19,4)
+RETURNS FLOAT
 RETURN (
     SELECT SUM(COALESCE(bd.nbHeuresNormales, 0) + COALESCE(bd.nbHeures30, 0) + COALESCE(bd.nbHeures60, 0)
              + COALESCE(bd.nbHeures100, 0) + COALESCE(bd.nbHeures60plus20, 0) + COALESCE(bd.nbHeures100plus20, 0))
