@@ -100,6 +100,9 @@ Partial Public Class frmDocker_Bordereau
             ' "12a", and nothing here catches it.
             Me.Docker_BordereauDetailTableAdapter.FillByNoBordereau(DockerDataSet1.docker_BordereauDetail, CInt(txtNoBordereau.Text))
             Me.Docker_BordereauEquipeTableAdapter.FillByNoBordereau(Me.DockerDataSet.docker_BordereauEquipe, CInt(txtNoBordereau.Text))
+            ' A team typed in the grid belongs to this slip, also where the grid adds its row before
+            ' the cell is in edit mode (Mono).
+            Me.DockerDataSet.docker_BordereauEquipe.idBordereauColumn.DefaultValue = CInt(txtNoBordereau.Text)
 
             TraitementJournee()
 

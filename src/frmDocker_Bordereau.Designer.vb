@@ -1038,6 +1038,7 @@ Partial Class frmDocker_Bordereau
         '
         'dgvEquipes
         '
+        Me.dgvEquipes.AllowUserToAddRows = False
         Me.dgvEquipes.AllowUserToResizeRows = False
         Me.dgvEquipes.AutoGenerateColumns = False
         Me.dgvEquipes.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

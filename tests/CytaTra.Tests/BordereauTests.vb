@@ -209,6 +209,22 @@ Public Class BordereauTests
     End Sub
 
     <Fact>
+    Public Sub A_team_is_added_to_the_slip_and_deleted()
+        Slip(9961, Lundi, "08:00", "16:00")
+        Dim f = Open(9961)
+        f.BindingNavigatorModifier.PerformClick()
+        ' Ajouter une équipe, the team number typed in the new row, then Enregistrer.
+        f.ToolStripButton10.PerformClick()
+        CType(f.DockerBordereauEquipeBindingSource.Current, DataRowView)("idEquipe") = 31
+        Say(DialogResult.OK, Sub() f.ToolStripButton16.PerformClick())
+        Assert.Equal(1, CInt(Ui.Sql("SELECT COUNT(*) FROM docker_BordereauEquipe WHERE idBordereau = 9961 AND idEquipe = 31")))
+        ' The current team is deleted once confirmed.
+        f.dgvEquipes.CurrentCell = f.dgvEquipes.Rows(0).Cells(1)
+        Say(DialogResult.Yes, Sub() f.ToolStripButton11.PerformClick())
+        Assert.Equal(0, CInt(Ui.Sql("SELECT COUNT(*) FROM docker_BordereauEquipe WHERE idBordereau = 9961")))
+    End Sub
+
+    <Fact>
     Public Sub The_ship_search_lists_finds_and_picks_a_ship_for_the_slip()
         Slip(9961, Lundi, "08:00", "12:00")
         Dim f = Open(9961)
