@@ -414,8 +414,8 @@ Partial Public Class frmDocker_Bordereau
     ''' <summary>
     ''' The first two characters of the start time are read as the hour. An hour below 20 sets the
     ''' morning flag to "Oui", otherwise "Non", and ticks Matin or Soir to match. For example,
-    ''' "07:30" gives 7, so "Oui", and "21:00" gives "Non". A text shorter than two characters, or one that is not numeric, leaves the flag
-    ''' unchanged.
+    ''' "07:30" gives 7, so "Oui", and "21:00" gives "Non". A text shorter than two characters, or
+    ''' one that is not numeric, leaves the flag unchanged.
     ''' </summary>
     Private Sub IndMatinSoir()
         Dim sHr, Hrdebut As String
