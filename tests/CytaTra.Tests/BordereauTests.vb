@@ -91,6 +91,7 @@ Public Class BordereauTests
         Assert.Equal("Le dossier Consignation/Manutention N° SLIP9-X n'existe pas dans TorriRia.", Messages.Single())
         Fill(f.txtNoDossier, "SLIP9-D1")
         Fill(f.cbCategorie, 9901)
+        Ui.Pump()
         Assert.Equal(9902, CInt(f.cbNavire.SelectedValue))
         Fill(f.dteBordereau, Lundi)
         Fill(f.cbFerie, "Non")
