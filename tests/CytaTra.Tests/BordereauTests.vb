@@ -55,6 +55,7 @@ Public Class BordereauTests
         GlobalVars.vpNoBordereau = no
         Dim f = MyProject.Forms.frmDocker_Bordereau
         f.Show()
+        f.Activate()
         Ui.Pump()
         Return f
     End Function
@@ -86,13 +87,13 @@ Public Class BordereauTests
         f.BindingNavigatorAddNewItem.PerformClick()
         Fill(f.cbEntreprise, 9901)
         Fill(f.txtNoBordereau, "9911")
+        Fill(f.txtNoDossier, "SLIP9-D1")
+        Fill(f.cbCategorie, 9901)
+        Assert.Equal(9902, CInt(f.cbNavire.SelectedValue))
         Fill(f.txtNoDossier, "SLIP9-X")
         Say(DialogResult.OK, Sub() f.cbCategorie.Focus())
         Assert.Equal("Le dossier Consignation/Manutention N° SLIP9-X n'existe pas dans TorriRia.", Messages.Single())
-        Fill(f.txtNoDossier, "SLIP9-D1")
-        Fill(f.cbCategorie, 9901)
-        Ui.Pump()
-        Assert.Equal(9902, CInt(f.cbNavire.SelectedValue))
+        f.txtNoDossier.Text = "SLIP9-D1"
         Fill(f.dteBordereau, Lundi)
         Fill(f.cbFerie, "Non")
         Fill(f.txtHreDebut, "08:00")
