@@ -32,6 +32,14 @@ Partial Public Class frmDocker_Bordereau
 
     End Function
 
+    ' The slip that Ajouter adds is shown, so that the header typed next fills the new slip and
+    ' not the one shown before (Mono's AddNew leaves the position where it was).
+    Private Sub DockerBordereauBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles DockerBordereauBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(DockerBordereauBindingSource(e.NewIndex), DataRowView).IsNew Then
+            DockerBordereauBindingSource.Position = e.NewIndex
+        End If
+    End Sub
+
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
 
         BindingNavigatorAddNewItem.Enabled = False
@@ -66,6 +74,8 @@ Partial Public Class frmDocker_Bordereau
     ''' </summary>
     Private Sub dgvEquipes_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvEquipes.CellValidated
         Try
+            ' Mono raises CellValidated before the typed value reaches the row: it is written first.
+            If dgvEquipes.IsCurrentCellInEditMode Then dgvEquipes.CurrentCell.Value = dgvEquipes.CurrentCell.ParseFormattedValue(dgvEquipes.CurrentCell.EditedFormattedValue, dgvEquipes.CurrentCell.InheritedStyle, Nothing, Nothing)
             DockerBordereauEquipeBindingSource.EndEdit()
             Docker_BordereauEquipeTableAdapter.Update(Me.DockerDataSet.docker_BordereauEquipe)
         Catch ex As Exception

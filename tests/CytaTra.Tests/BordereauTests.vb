@@ -83,7 +83,9 @@ Public Class BordereauTests
 
     <Fact>
     Public Sub A_new_slip_takes_its_ship_from_the_file_and_is_saved()
-        Dim f = Open(0)
+        ' Added while another slip is shown, which stays as it was.
+        Slip(9910, Lundi, "06:00", "12:00")
+        Dim f = Open(9910)
         f.BindingNavigatorAddNewItem.PerformClick()
         Fill(f.cbEntreprise, 9901)
         Fill(f.txtNoBordereau, "9911")
@@ -104,6 +106,7 @@ Public Class BordereauTests
         Assert.Equal("Enregistrement fait avec succès", Messages.Last())
         Assert.Equal("9902|Oui|Non|1|0|1|0|SLIP9-D1|9901|08:00|18:00|1500", CStr(Ui.Sql("SELECT CONCAT(idNavire, '|', Matin, '|', Ferie, '|', indMatin, '|', indSoir, '|', indLundi, '|', indMardi, '|', NoDossier, '|', idSignataire, '|', HeureDebut, '|', HeureFin, '|', CAST(PrimeSalissure AS INT)) FROM docker_Bordereau WHERE idBordereau = 9911")))
         Assert.True(f.gbPersonnel.Enabled AndAlso f.gbEquipes.Enabled)
+        Assert.Equal("06:00", CStr(Ui.Sql("SELECT HeureDebut FROM docker_Bordereau WHERE idBordereau = 9910")))
     End Sub
 
     ' Answers the worker-line dialog: types the matricule (and the normal hours when given), leaves
@@ -215,11 +218,18 @@ Public Class BordereauTests
         Slip(9961, Lundi, "08:00", "16:00")
         Dim f = Open(9961)
         f.BindingNavigatorModifier.PerformClick()
-        ' Ajouter une équipe, the team number typed in the new row, then Enregistrer.
+        ' Ajouter une équipe, the team number typed in the new row: saved as the cell is left,
+        ' with no message; then the number is changed in the same way.
         f.ToolStripButton10.PerformClick()
-        CType(f.DockerBordereauEquipeBindingSource.Current, DataRowView)("idEquipe") = 31
-        Say(DialogResult.OK, Sub() f.ToolStripButton16.PerformClick())
-        Assert.Equal(1, CInt(Ui.Sql("SELECT COUNT(*) FROM docker_BordereauEquipe WHERE idBordereau = 9961 AND idEquipe = 31")))
+        For Each no In {31, 32}
+            f.dgvEquipes.CurrentCell = f.dgvEquipes.Rows(0).Cells(1)
+            f.dgvEquipes.BeginEdit(True)
+            f.dgvEquipes.EditingControl.Text = CStr(no)
+            Say(DialogResult.OK, Sub() f.dgvEquipes.EndEdit())
+            Assert.Empty(Messages)
+            Assert.Equal(no, CInt(Ui.Sql("SELECT MIN(idEquipe) FROM docker_BordereauEquipe WHERE idBordereau = 9961")))
+            Assert.Equal(1, CInt(Ui.Sql("SELECT COUNT(*) FROM docker_BordereauEquipe WHERE idBordereau = 9961")))
+        Next
         ' The current team is deleted once confirmed.
         f.dgvEquipes.CurrentCell = f.dgvEquipes.Rows(0).Cells(1)
         Say(DialogResult.Yes, Sub() f.ToolStripButton11.PerformClick())
