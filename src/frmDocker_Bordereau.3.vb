@@ -40,6 +40,14 @@ Partial Public Class frmDocker_Bordereau
         End If
     End Sub
 
+    ' The delete buttons, detached from their navigators in Actualiser, no longer follow the rows
+    ' by themselves: each is enabled while its list has a row to delete.
+    Private Sub Lignes_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles DockerBordereauBindingSource.ListChanged, DockerBordereauEquipeBindingSource.ListChanged, DockerBordereauDetailBindingSource.ListChanged
+        BindingNavigatorDeleteItem.Enabled = DockerBordereauBindingSource.Count > 0
+        ToolStripButton11.Enabled = DockerBordereauEquipeBindingSource.Count > 0
+        bnPersonnelSupp.Enabled = DockerBordereauDetailBindingSource.Count > 0
+    End Sub
+
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
 
         BindingNavigatorAddNewItem.Enabled = False

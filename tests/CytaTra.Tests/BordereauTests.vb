@@ -230,10 +230,12 @@ Public Class BordereauTests
             Assert.Equal(no, CInt(Ui.Sql("SELECT MIN(idEquipe) FROM docker_BordereauEquipe WHERE idBordereau = 9961")))
             Assert.Equal(1, CInt(Ui.Sql("SELECT COUNT(*) FROM docker_BordereauEquipe WHERE idBordereau = 9961")))
         Next
-        ' The current team is deleted once confirmed.
+        ' The current team is deleted once confirmed; the delete button is there while a team is.
+        Assert.True(f.ToolStripButton11.Enabled)
         f.dgvEquipes.CurrentCell = f.dgvEquipes.Rows(0).Cells(1)
         Say(DialogResult.Yes, Sub() f.ToolStripButton11.PerformClick())
         Assert.Equal(0, CInt(Ui.Sql("SELECT COUNT(*) FROM docker_BordereauEquipe WHERE idBordereau = 9961")))
+        Assert.False(f.ToolStripButton11.Enabled)
     End Sub
 
     <Fact>
