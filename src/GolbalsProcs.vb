@@ -161,6 +161,19 @@ Module GolbalsProcs
         Next
     End Sub
 
+    'PROCEDURE ECRIVANT CHAQUE CHAMP LIE DANS LA LIGNE COURANTE
+    'Also the fields set by code that the user never left, which ending the edit alone does not
+    'take (ship, weekday, morning/evening, sequence). A field that does not convert (a blank
+    'bonus) keeps the row's value.
+    Public Sub EcrireChamps(ByVal bs As BindingSource)
+        For Each b As Binding In bs.CurrencyManager.Bindings
+            Try
+                b.WriteValue()
+            Catch ex As Exception
+            End Try
+        Next
+    End Sub
+
     'Procédure permettant d'autoriser une opération
     'Procédure permettant de retourner vrai si une opération est autorisée
     Public Function OperationAutorisee(ByVal idCaisse As Integer, ByVal idAgence As Integer, ByVal idEmp As Integer) As Boolean

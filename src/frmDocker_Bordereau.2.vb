@@ -50,7 +50,7 @@ Partial Public Class frmDocker_Bordereau
             TraitementJournee()
             IndMatinSoir()
             Me.Validate()
-            EcrireEntete()
+            EcrireChamps(Me.DockerBordereauBindingSource)
             Me.DockerBordereauBindingSource.EndEdit()
             ' The slip is written first, then its teams, then its worker rows, because the child
             ' rows are tied to the slip by its number.

@@ -275,7 +275,7 @@ Partial Public Class frmDocker_Bordereau
             End If
 
             Me.Validate()
-            EcrireEntete()
+            EcrireChamps(Me.DockerBordereauBindingSource)
 
             ' The slip header is saved before its teams and details, so the child rows are written
             ' after the slip they refer to. Details live in DockerDataSet1, apart from the header
@@ -387,7 +387,7 @@ Partial Public Class frmDocker_Bordereau
             IndMatinSoir()
 
             Me.Validate()
-            EcrireEntete()
+            EcrireChamps(Me.DockerBordereauBindingSource)
 
             Me.DockerBordereauBindingSource.EndEdit()
             Me.Docker_BordereauTableAdapter.Update(Me.DockerDataSet.docker_Bordereau)
@@ -403,20 +403,6 @@ Partial Public Class frmDocker_Bordereau
         Catch ex As Exception
             MsgBox(ex.Message())
         End Try
-    End Sub
-
-    ''' <summary>
-    ''' Writes every header field into the slip row, also those set by code that the user never
-    ''' left (ship, weekday, morning/evening), which ending the edit alone does not take. A field
-    ''' that does not convert (a blank bonus) keeps the row's value.
-    ''' </summary>
-    Private Sub EcrireEntete()
-        For Each b As Binding In Me.DockerBordereauBindingSource.CurrencyManager.Bindings
-            Try
-                b.WriteValue()
-            Catch ex As Exception
-            End Try
-        Next
     End Sub
 
     Private Sub ToolStripButton16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton16.Click

@@ -74,15 +74,8 @@ Public Class frmDocker_BordereauDetail
             ' Validate pushes pending text into the binding, and EndEdit commits the row. Both
             ' must run before Update, or the last edit is not written.
             Me.Validate()
-            ' The slip number, sequence and hours are set by code; each field is written into the
-            ' row, as ending the edit alone does not take them. A field that does not convert keeps
-            ' the row's value.
-            For Each b As Binding In Me.DockerBordereauDetailBindingSource.CurrencyManager.Bindings
-                Try
-                    b.WriteValue()
-                Catch ex As Exception
-                End Try
-            Next
+            ' The slip number, sequence and hours are set by code, so each field is written.
+            EcrireChamps(Me.DockerBordereauDetailBindingSource)
             Me.DockerBordereauDetailBindingSource.EndEdit()
             Me.Docker_BordereauDetailTableAdapter.Update(Me.DockerDataSet.docker_BordereauDetail)
 
