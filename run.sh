@@ -18,7 +18,7 @@ test)
     dotnet build tests/CytaTra.Tests/CytaTra.Tests.vbproj -c Debug
     bash stubs/SqlServer/db.sh start
     log=$(mktemp) rc=0
-    DOTNET_CLI_UI_LANGUAGE=en xvfb-run -a -s "-screen 0 1600x1000x24" \
+    DOTNET_CLI_UI_LANGUAGE=en xvfb-run -a -e /dev/stderr -s "-screen 0 1600x1000x24" \
         dotnet test tests/CytaTra.Tests/CytaTra.Tests.vbproj --no-build -c Debug | tee "$log" || rc=$?
     sed -nE 's/.*Failed: +([0-9]+), Passed: +([0-9]+).*/\2 passed, \1 failed/p' "$log"
     exit $rc
