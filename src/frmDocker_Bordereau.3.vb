@@ -32,11 +32,12 @@ Partial Public Class frmDocker_Bordereau
 
     End Function
 
-    ' The slip that Ajouter adds is shown, so that the header typed next fills the new slip and
+    ' The slip or team that Ajouter adds is shown, so that what is typed next fills the new row and
     ' not the one shown before (Mono's AddNew leaves the position where it was).
-    Private Sub DockerBordereauBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles DockerBordereauBindingSource.ListChanged
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(DockerBordereauBindingSource(e.NewIndex), DataRowView).IsNew Then
-            DockerBordereauBindingSource.Position = e.NewIndex
+    Private Sub Ajout_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles DockerBordereauBindingSource.ListChanged, DockerBordereauEquipeBindingSource.ListChanged
+        Dim bs As BindingSource = CType(sender, BindingSource)
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(bs(e.NewIndex), DataRowView).IsNew Then
+            bs.Position = e.NewIndex
         End If
     End Sub
 
@@ -84,11 +85,15 @@ Partial Public Class frmDocker_Bordereau
         Try
             ' Mono raises CellValidated before the typed value reaches the row: it is written first.
             If dgvEquipes.IsCurrentCellInEditMode Then dgvEquipes.CurrentCell.Value = dgvEquipes.CurrentCell.ParseFormattedValue(dgvEquipes.CurrentCell.EditedFormattedValue, dgvEquipes.CurrentCell.InheritedStyle, Nothing, Nothing)
+            ' Mono's DataView announces a committed team a second time, and the grid added an
+            ' empty line for it: the commit is not passed on to the grid.
+            DockerBordereauEquipeBindingSource.RaiseListChangedEvents = False
             DockerBordereauEquipeBindingSource.EndEdit()
             Docker_BordereauEquipeTableAdapter.Update(Me.DockerDataSet.docker_BordereauEquipe)
         Catch ex As Exception
             MsgBox(ex.Message())
-
+        Finally
+            DockerBordereauEquipeBindingSource.RaiseListChangedEvents = True
         End Try
     End Sub
 

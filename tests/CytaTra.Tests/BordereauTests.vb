@@ -218,23 +218,26 @@ Public Class BordereauTests
         Slip(9961, Lundi, "08:00", "16:00")
         Dim f = Open(9961)
         f.BindingNavigatorModifier.PerformClick()
-        ' Ajouter une équipe, the team number typed in the new row: saved as the cell is left,
-        ' with no message; then the number is changed in the same way.
-        f.ToolStripButton10.PerformClick()
-        For Each no In {31, 32}
-            f.dgvEquipes.CurrentCell = f.dgvEquipes.Rows(0).Cells(1)
+        ' Ajouter une équipe, the team number typed in the row it makes current: saved as the cell
+        ' is left, with no message; then the number is changed, and a second team added.
+        For Each no In {31, 32, 33}
+            If no <> 32 Then f.ToolStripButton10.PerformClick()
+            f.dgvEquipes.CurrentCell = f.dgvEquipes.Rows(f.DockerBordereauEquipeBindingSource.Position).Cells(1)
             f.dgvEquipes.BeginEdit(True)
             f.dgvEquipes.EditingControl.Text = CStr(no)
             Say(DialogResult.OK, Sub() f.dgvEquipes.EndEdit())
             Assert.Empty(Messages)
-            Assert.Equal(no, CInt(Ui.Sql("SELECT MIN(idEquipe) FROM docker_BordereauEquipe WHERE idBordereau = 9961")))
-            Assert.Equal(1, CInt(Ui.Sql("SELECT COUNT(*) FROM docker_BordereauEquipe WHERE idBordereau = 9961")))
+            Assert.Equal(1, CInt(Ui.Sql("SELECT COUNT(*) FROM docker_BordereauEquipe WHERE idBordereau = 9961 AND idEquipe = @p0", no)))
         Next
+        Assert.Equal(2, CInt(Ui.Sql("SELECT COUNT(*) FROM docker_BordereauEquipe WHERE idBordereau = 9961")))
+        Assert.Equal(2, f.dgvEquipes.Rows.Count)
         ' The current team is deleted once confirmed; the delete button is there while a team is.
-        Assert.True(f.ToolStripButton11.Enabled)
-        f.dgvEquipes.CurrentCell = f.dgvEquipes.Rows(0).Cells(1)
-        Say(DialogResult.Yes, Sub() f.ToolStripButton11.PerformClick())
-        Assert.Equal(0, CInt(Ui.Sql("SELECT COUNT(*) FROM docker_BordereauEquipe WHERE idBordereau = 9961")))
+        For Each remaining In {1, 0}
+            Assert.True(f.ToolStripButton11.Enabled)
+            f.dgvEquipes.CurrentCell = f.dgvEquipes.Rows(0).Cells(1)
+            Say(DialogResult.Yes, Sub() f.ToolStripButton11.PerformClick())
+            Assert.Equal(remaining, CInt(Ui.Sql("SELECT COUNT(*) FROM docker_BordereauEquipe WHERE idBordereau = 9961")))
+        Next
         Assert.False(f.ToolStripButton11.Enabled)
     End Sub
 
