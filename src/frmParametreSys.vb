@@ -8,8 +8,9 @@ Public Class frmParametreSys
 
     Private Sub BindingNavigatorEnregistrer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorEnregistrer.Click
         ' Validate and EndEdit push the focused text box into the row; without them Update misses
-        ' the last edit.
+        ' the last edit. Mono's Validate does not, so the bound fields write their values themselves.
         Me.Validate()
+        EcrireChamps(Me.ParametresysBindingSource)
         Me.ParametresysBindingSource.EndEdit()
         Me.Parametre_sysTableAdapter.Update(Me.DbfentelinDataSet.Parametre_sys)
         MsgBox("Enregistrement fait avec succès", MsgBoxStyle.Exclamation)

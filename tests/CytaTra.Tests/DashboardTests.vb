@@ -322,8 +322,8 @@ Public Class DashboardTests
                              Return
                          End If
                          locked = Not p.txtCode.Enabled AndAlso Not p.txtDescriptinon.Enabled AndAlso p.txtCode.Text = "Z12P"
+                         p.txtValeur.Focus() ' typed in the box and saved without leaving it
                          p.txtValeur.Text = "15"
-                         p.txtValeur.DataBindings("Text").WriteValue() ' as leaving the box does
                          p.BindingNavigatorEnregistrer.PerformClick()
                          p.Close()
                      End Sub, Sub() f.ModifierLesParamètresToolStripMenuItem.PerformClick())
