@@ -22,13 +22,13 @@ Public Class frmRechercheBordereau
                 ' Ticking either picker selects the period query, and an unchecked picker still
                 ' passes its current Value as the other bound.
                 If dteDebut.Checked Or dteFin.Checked Then
-                    frmLstBordereau.Vue_docker_bordereauTableAdapter.FillByDossierPeriode(frmLstBordereau.DockerDataSet.vue_docker_bordereau, txtNoDossier.Text, dteDebut.Value, dteFin.Value)
+                    frmLstBordereau.Vue_docker_bordereauTableAdapter.FillByDossierPeriode(frmLstBordereau.DockerDataSet.vue_docker_bordereau, txtNoDossier.Text, dteDebut.Value.Date, dteFin.Value.Date)
                 Else
                     frmLstBordereau.Vue_docker_bordereauTableAdapter.FillByDossier(frmLstBordereau.DockerDataSet.vue_docker_bordereau, txtNoDossier.Text)
                 End If
             Else
                 If dteDebut.Checked Or dteFin.Checked Then
-                    frmLstBordereau.Vue_docker_bordereauTableAdapter.FillByPeriode(frmLstBordereau.DockerDataSet.vue_docker_bordereau, dteDebut.Value, dteFin.Value)
+                    frmLstBordereau.Vue_docker_bordereauTableAdapter.FillByPeriode(frmLstBordereau.DockerDataSet.vue_docker_bordereau, dteDebut.Value.Date, dteFin.Value.Date)
                 Else
                     ' With no criterion at all, every slip is loaded.
                     frmLstBordereau.Vue_docker_bordereauTableAdapter.Fill(frmLstBordereau.DockerDataSet.vue_docker_bordereau)

@@ -263,7 +263,8 @@ Public Class ConsultationTests
         rech.btnAfficher.PerformClick()
         Assert.Equal("11103", Ids(t))
         rech.txtNoBordereau.Text = ""
-        rech.dteDebut.Value = New Date(2003, 2, 15) : rech.dteFin.Value = New Date(2003, 3, 31)
+        ' A period from the day of 11102 to the day of 11103, at the time of day the pickers keep.
+        rech.dteDebut.Value = New Date(2003, 2, 20, 14, 35, 0) : rech.dteFin.Value = New Date(2003, 3, 5, 14, 35, 0)
         rech.dteDebut.Checked = True : rech.dteFin.Checked = True
         rech.btnAfficher.PerformClick()
         Assert.Equal("11102", Ids(t))
