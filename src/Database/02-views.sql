@@ -153,8 +153,9 @@ FROM Facture_Detail fd
   INNER JOIN Facture f ON fd.IDFacture = f.IDFacture
   INNER JOIN Unite u ON fd.idUnite = u.idUnite;
 
--- One row per invoice line, with the invoice, its client, currency and dossier (transit,
--- transport or consignment/handling), as the printed invoice needs them.
+-- One row per invoice (the program's Vue_Facture table is keyed on IdFacture), with its client,
+-- currency and dossier (transit, transport or consignment/handling). NoLigne is the number of its
+-- lines and mntTotal their total; a single line's columns (Reference...libUnite) are left empty.
 CREATE OR REPLACE VIEW Vue_Facture AS
 SELECT f.IDFacture, f.IDFactureMere, f.NoDossier, f.idTypeFacture, tf.libTypeFacture, f.idcategFact,
        f.DateFacture, f.dteecheance, f.Objet, f.Note, f.IDStatut,
@@ -166,8 +167,9 @@ SELECT f.IDFacture, f.IDFactureMere, f.NoDossier, f.idTypeFacture, tf.libTypeFac
        f.GenCargo_ImpCont, f.GenCargo_ImpVehi, f.Impression_Date, f.Impression_User,
        CAST(NULL AS SIGNED) AS idConditionsReglement, CAST(NULL AS CHAR(50)) AS ConditionsReglement,
        CAST(NULL AS CHAR(50)) AS libConditionReglement,
-       fd.NoLigne, fd.Reference, fd.Designation, fd.PrixUnitaire, fd.Quantite, fd.idUnite, u.libUnite,
-       fd.Total AS mntTotal,
+       fd.NoLigne, CAST(NULL AS CHAR(50)) AS Reference, CAST(NULL AS CHAR(250)) AS Designation,
+       CAST(NULL AS DECIMAL(19,4)) AS PrixUnitaire, CAST(NULL AS DOUBLE) AS Quantite,
+       CAST(NULL AS SIGNED) AS idUnite, CAST(NULL AS CHAR(50)) AS libUnite, fd.mntTotal,
        COALESCE(dt.numContrat, dtp.numContrat) AS numContrat, COALESCE(dt.NoBL, dtp.NoBL) AS NoBL,
        dt.NoBL AS numBL, COALESCE(dt.NoBonCommande, dtp.NoBonCommande) AS NoBonCommande,
        dt.LTA, COALESCE(dt.IdNavire, dtp.IdNavire) AS IdNavire, nv.LibNav,
@@ -186,8 +188,8 @@ FROM Facture f
   INNER JOIN TypeFacture tf ON f.idTypeFacture = tf.idTypeFacture
   INNER JOIN Devise d ON f.IDDevise = d.IDDevise
   LEFT JOIN Devise dn ON f.idDeviseMntNet = dn.IDDevise
-  LEFT JOIN Facture_Detail fd ON fd.IDFacture = f.IDFacture
-  LEFT JOIN Unite u ON fd.idUnite = u.idUnite
+  LEFT JOIN (SELECT IDFacture, COUNT(*) AS NoLigne, SUM(Total) AS mntTotal
+             FROM Facture_Detail GROUP BY IDFacture) fd ON fd.IDFacture = f.IDFacture
   LEFT JOIN DossierTransit dt ON dt.NoDossier = f.NoDossier
   LEFT JOIN DossierTransport dtp ON dtp.NoDossier = f.NoDossier
   LEFT JOIN DossierConsManu cm ON cm.NoDossier = f.NoDossier

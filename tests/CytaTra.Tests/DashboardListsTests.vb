@@ -14,6 +14,7 @@ Public Class DashboardListsTests
             Ui.Sql("DELETE FROM " & t & " WHERE NoDossier LIKE 'D13-%'")
         Next
         Ui.Sql("DELETE FROM caTransaction WHERE idCaisse = 1301")
+        Ui.Sql("DELETE FROM Facture_Detail WHERE IDFacture LIKE 'F13-%'")
         For Each t In {"TypeDossierTransit|idType", "TypeDossierTransport|idType", "TypeDossierConsManu|idType", "TypeFacture|idTypeFacture", "TypePieceCaisse|idTypePiece", "navires|idNav", "tblPrefecture|idPrefect", "Devise|IDDevise", "caCaisse|idCaisse"}
             Ui.Sql("DELETE FROM " & t.Split("|"c)(0) & " WHERE " & t.Split("|"c)(1) & " BETWEEN 1301 AND 1309")
         Next
@@ -37,6 +38,8 @@ Public Class DashboardListsTests
         Ui.Sql("INSERT INTO Facture (IDFacture, NoDossier, idTypeFacture, DateFacture, IDClient, IDDevise, IDStatut, mntTotalHT, MntTVA, mntTotalTTC) VALUES " &
                "('F13-1', 'D13-T1', 1301, '2013-03-25', 'D13CL1', 1301, 1, 1000, 180, 1180), ('F13-2', 'D13-T2', 1302, '2013-03-28', 'D13CL2', 1302, 6, 500, 0, 500), " &
                "('F13-3', 'D13-C1', 1301, '2013-04-02', 'D13CL2', 1301, 6, 300, 0, 300)")
+        ' F13-2 has two lines (issue 20).
+        Ui.Sql("INSERT INTO Facture_Detail (IDFacture, NoLigne, Designation, PrixUnitaire, Quantite, idUnite, Total) VALUES ('F13-2', 1, 'D13 Fret', 300, 1, 1, 300), ('F13-2', 2, 'D13 Manutention', 100, 2, 1, 200)")
         Ui.Sql("INSERT INTO Dossier_Debours (idPiece, NoDossier, Date, mntDebours, Identifiant, aRefacturer, idTypePiece, dteCreation, dtePaiement) VALUES " &
                "(UUID(), 'D13-T1', '2013-03-11', 500, 1, 'Oui', 1301, '2013-03-11', '2013-03-11'), (UUID(), 'D13-T1', '2013-03-12', 200, 2, 'Non', 1302, '2013-03-12', '2013-03-12'), " &
                "(UUID(), 'D13-T3', '2013-04-06', 100, 3, 'Oui', 1301, '2013-04-06', '2013-04-06'), (UUID(), 'D13-C1', '2013-03-21', 50, 4, 'Non', 1301, '2013-03-21', NULL)")
@@ -54,6 +57,9 @@ Public Class DashboardListsTests
         If Not Dash.IsDisposed Then Dash.Close()
         MyProject.Forms.frmTableauGestion = Nothing
     End Sub
+
+    ' What frmAffFacture shows of F13-2.
+    Private Const F13_2 = "F13-2|D13-T2 Client D13 Deux 28/03/2013 500,0000 D1E D13 Avoir"
 
     ' The dossier (or invoice) numbers of this test's rows that a grid shows, sorted.
     Private Shared Function Mine(grid As DataGridView, Optional column As String = "NoDossier") As String
@@ -97,6 +103,13 @@ Public Class DashboardListsTests
                          f.Close()
                      End Sub, action)
         Return seen
+    End Function
+
+    ' What frmAffFacture shows: the invoice number, then each row of its grid as displayed.
+    Private Shared Function Invoice(f As Form) As String
+        Dim a = CType(f, frmAffFacture)
+        Return a.txtNoFacture.Text & "|" & String.Join("|", a.DataGridView1.Rows.Cast(Of DataGridViewRow)().
+            Select(Function(r) String.Join(" ", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.FormattedValue))))
     End Function
 
     ' What the report viewer of frmImpression holds: path, data set name, rows and parameters (the
@@ -156,9 +169,8 @@ Public Class DashboardListsTests
         Assert.Equal("D13-C1", Mine(Dash.dgvFactures))
         Filter(Dash.FiltreFactType, Nothing, Dash.FiltreFactStatut, Nothing, Dash.FiltreFactAnnee, 1, Dash.FiltreFactMois, Nothing)
         Assert.Equal("D13-C1 D13-T1 D13-T2", Mine(Dash.dgvFactures))
-        Dim shown = Opened(Function(f) Rows(CType(f, frmAffFacture).DbfentelinDataSet, "Vue_Facture").First()("IDFacture").ToString(),
-                           Sub() DoubleClick(Dash.dgvFactures, RowOf(Dash.dgvFactures, "D13-T2"), 0))
-        Assert.Equal("F13-2", shown)
+        Dim shown = Opened(AddressOf Invoice, Sub() DoubleClick(Dash.dgvFactures, RowOf(Dash.dgvFactures, "D13-T2"), 0))
+        Assert.Equal(F13_2, shown)
     End Sub
 
     <Fact>
@@ -224,9 +236,23 @@ Public Class DashboardListsTests
         Dash.BindingNavigatorBtnRechFact.PerformClick()
         Assert.Equal("F13-2", Mine(Dash.dgvComptaFactures, "idFacture"))
         Assert.Equal("D13-T2", Mine(Dash.dgvComptaDossiers))
-        Dim shown = Opened(Function(f) Rows(CType(f, frmAffFacture).DbfentelinDataSet, "Vue_Facture").First()("IDFacture").ToString(),
-                           Sub() DoubleClick(Dash.dgvComptaFactures, 0, 0))
-        Assert.Equal("F13-2", shown)
+        Dim shown = Opened(AddressOf Invoice, Sub() DoubleClick(Dash.dgvComptaFactures, 0, 0))
+        Assert.Equal(F13_2, shown)
+    End Sub
+
+    ' Issue 20: the two-line invoice opens from its dossier's invoice list (frmFactures, opened by
+    ' the transit dossiers' Facture menu) as one row: number, client, date, amount and currency.
+    <Fact>
+    Public Sub A_two_line_invoice_opens_from_its_dossier_s_invoice_list()
+        GlobalVars.vpFiltreNoDossier = "D13-T2"
+        MyProject.Forms.frmFactures = Nothing
+        Dim l = MyProject.Forms.frmFactures
+        l.Show()
+        l.dgvFactures.CurrentCell = l.dgvFactures.Rows(0).Cells(1)
+        Dim shown = Opened(AddressOf Invoice, Sub() GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).
+                               Invoke(l.dgvFactures, {New DataGridViewCellEventArgs(1, 0)}))
+        l.Close()
+        Assert.Equal(F13_2, shown)
     End Sub
 
     ' The rules of the totals: débours and prestations follow the dossier filters (activity by its
