@@ -25,7 +25,7 @@ Public Class frmAffDossierTransit
 
     End Sub
 
-    Private Sub dgvFactures_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvFactures.CellContentDoubleClick
+    Private Sub dgvFactures_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvFactures.CellDoubleClick
         ' Cells(0) is the IDFacture column by collection index, so users reordering columns does
         ' not change it.
         vpNofacture = CStr(dgvFactures.Rows(dgvFactures.CurrentCell.RowIndex).Cells(0).Value)

@@ -54,7 +54,7 @@ Public Class frmDossiersTransit
 
     Private Sub dgvDossiersTransit_CellContentDoubleClick(ByVal sender As Object,  _
         ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles  _
-        dgvDossiersTransit.CellContentDoubleClick
+        dgvDossiersTransit.CellDoubleClick
         ' Uses the current row's first column, not e.RowIndex, as the menu handlers do.
         GlobalVars.vpFiltreNoDossier = dgvDossiersTransit.Rows(dgvDossiersTransit.CurrentCell.RowIndex).Cells(0).Value
         frmAffDossierTransit.ShowDialog()

@@ -48,7 +48,7 @@ Partial Public Class frmTableauGestion
         End If
     End Sub
 
-    Private Sub dgvTransitTypeStatut_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvTransitTypeStatut.CellContentDoubleClick
+    Private Sub dgvTransitTypeStatut_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvTransitTypeStatut.CellDoubleClick
         ' Column 0 holds the file type and column 3 the status. Moving or reordering grid columns
         ' changes what is passed here.
         vpFiltreTypeDossier = dgvTransitTypeStatut.Rows(dgvTransitTypeStatut.CurrentCell.RowIndex).Cells(0).Value
@@ -73,7 +73,7 @@ Partial Public Class frmTableauGestion
         frmDossiersTransit.ShowDialog()
     End Sub
 
-    Private Sub dgvTransitType_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvTransitType.CellContentDoubleClick
+    Private Sub dgvTransitType_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvTransitType.CellDoubleClick
         vpFiltreTypeDossier = dgvTransitType.Rows(dgvTransitType.CurrentCell.RowIndex).Cells(0).Value
         ' Reset to 0 so a status left by an earlier click on the status grid does not carry over
         ' into this type-only selection.
@@ -94,7 +94,7 @@ Partial Public Class frmTableauGestion
         frmDossiersTransit.ShowDialog()
     End Sub
 
-    Private Sub dgvDebours_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvDebours.CellContentDoubleClick
+    Private Sub dgvDebours_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvDebours.CellDoubleClick
         vpFiltreTypeDossier = dgvDebours.Rows(dgvDebours.CurrentCell.RowIndex).Cells(0).Value
         ' Year and month come from cells 2 and 3 of the clicked row, not from the filter combos,
         ' so this ignores the checkbox state.
@@ -183,7 +183,7 @@ Partial Public Class frmTableauGestion
         AppliquerFiltreTransport()
     End Sub
 
-    Private Sub dgvTransportType_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvTransportType.CellContentDoubleClick
+    Private Sub dgvTransportType_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvTransportType.CellDoubleClick
         vpFiltreTypeDossier = dgvTransportType.Rows(dgvTransportType.CurrentCell.RowIndex).Cells(0).Value
         ' Status is cleared here for the same reason as on the transit type grid.
         vpFiltreStatutDossier = 0
@@ -205,7 +205,7 @@ Partial Public Class frmTableauGestion
         frmDossiersTransport.ShowDialog()
     End Sub
 
-    Private Sub dgvFactures_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvFactures.CellContentDoubleClick
+    Private Sub dgvFactures_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvFactures.CellDoubleClick
         ' The grid shows no invoice number column: it is read from the bound Vue_Facture row.
         vpNofacture = dgvFactures.Rows(dgvFactures.CurrentCell.RowIndex).DataBoundItem("IDFacture")
         frmAffFacture.ShowDialog()

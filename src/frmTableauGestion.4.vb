@@ -206,7 +206,7 @@ Partial Public Class frmTableauGestion
 
     End Sub
 
-    Private Sub dgvIndParametres_CellContentDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvIndParametres.CellContentDoubleClick
+    Private Sub dgvIndParametres_CellDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvIndParametres.CellDoubleClick
         ' Validate and EndEdit push the cell being edited into the dataset first. Without them the
         ' last typed value would not be among the changes Update writes.
         Me.Validate()

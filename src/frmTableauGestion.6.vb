@@ -175,7 +175,7 @@ Partial Public Class frmTableauGestion
         Me.AppliquerFiltreDosTransit()
     End Sub
 
-    Private Sub dgvTransportTypeStatut_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvTransportTypeStatut.CellContentDoubleClick
+    Private Sub dgvTransportTypeStatut_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvTransportTypeStatut.CellDoubleClick
         ' The row comes from CurrentCell, not from e.RowIndex, so a current cell must exist.
         ' Column 0 supplies the type and column 3 the status, so reordering the grid's columns
         ' would change what is passed on.

@@ -215,7 +215,7 @@ Partial Public Class frmTableauGestion
         Cursor.Current = Cursors.Default
     End Sub
 
-    Private Sub dgvComptaFactures_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvComptaFactures.CellContentDoubleClick
+    Private Sub dgvComptaFactures_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvComptaFactures.CellDoubleClick
         Try
             ' Any error here, for instance when there is no current cell, is swallowed, and the
             ' double-click then does nothing.

@@ -80,10 +80,10 @@ Public Class DashboardListsTests
         Next
     End Sub
 
-    ' A double-click on a grid cell's content, as the user does it.
+    ' A double-click on a grid cell, as the user does it: the cell becomes current, the grid raises CellDoubleClick.
     Private Shared Sub DoubleClick(grid As DataGridView, row As Integer, col As Integer)
         grid.CurrentCell = grid.Rows(row).Cells(col)
-        grid.GetType().GetMethod("OnCellContentDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).
+        grid.GetType().GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).
             Invoke(grid, {New DataGridViewCellEventArgs(col, row)})
     End Sub
 

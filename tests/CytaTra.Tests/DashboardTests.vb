@@ -80,10 +80,10 @@ Public Class DashboardTests
         Return If(row Is Nothing, Nothing, row.Cells(col).Value)
     End Function
 
-    ' A user's double-click on a cell's content.
+    ' A user's double-click on a cell: its first click makes the cell current, then the grid raises CellDoubleClick.
     Private Shared Sub DoubleClick(g As DataGridView, row As Integer, col As Integer)
         g.CurrentCell = g.Rows(row).Cells(col)
-        GetType(DataGridView).GetMethod("OnCellContentDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(col, row)})
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(col, row)})
     End Sub
 
     Private Shared Function RowOf(g As DataGridView, col As Integer, value As Object) As Integer
@@ -218,8 +218,7 @@ Public Class DashboardTests
                            Case TypeOf w Is frmDossiersTransit
                                Dim d = CType(w, frmDossiersTransit)
                                seen("dossiers") = String.Join(",", Rows(d.dgvDossiersTransit).OrderBy(Function(s) s))
-                               d.dgvDossiersTransit.CurrentCell = d.dgvDossiersTransit.Rows(RowOf(d.dgvDossiersTransit, 0, "Z12-T1")).Cells(0)
-                               d.AfficherLesDétailsDuDossierToolStripMenuItem.PerformClick()
+                               DoubleClick(d.dgvDossiersTransit, RowOf(d.dgvDossiersTransit, 0, "Z12-T1"), 2)
                            Case TypeOf w Is frmAffDossierTransit
                                Dim a = CType(w, frmAffDossierTransit)
                                seen("detail") = a.txtNoDossier.Text & "|" & a.txtNumContrat.Text & "|" & String.Join(",", Rows(a.DataGridView1, 6)) & "|" &
