@@ -80,6 +80,7 @@ Partial Class frmDossiersTransit
         Me.dgvDossiersTransit.AutoGenerateColumns = False
         Me.dgvDossiersTransit.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvDossiersTransit.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.NoDossierDataGridViewTextBoxColumn, Me.DateReceptionDocDataGridViewTextBoxColumn, Me.LibTypeDataGridViewTextBoxColumn, Me.LibStatutDataGridViewTextBoxColumn, Me.LibClientDataGridViewTextBoxColumn, Me.NumContratDataGridViewTextBoxColumn, Me.DevisDataGridViewTextBoxColumn, Me.DteSysDataGridViewTextBoxColumn})
+        Me.dgvDossiersTransit.ContextMenuStrip = Me.cms_DossiersTransit ' Mono shows the grid's menu on a right-click, never a column's
         Me.dgvDossiersTransit.DataSource = Me.VueDossierTransitBindingSource
         Me.dgvDossiersTransit.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dgvDossiersTransit.Location = New System.Drawing.Point(0, 0)

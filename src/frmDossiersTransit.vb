@@ -31,8 +31,8 @@ Public Class frmDossiersTransit
 
     Private Sub FactureToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FactureToolStripMenuItem.Click
         ' Cells(0) is NoDossier by collection index, so columns reordered by the user do not
-        ' change it. A right-click does not move the current cell, so this reads the current row,
-        ' not necessarily the clicked one. A current cell must exist.
+        ' change it. Mono's grid makes the right-clicked cell current, so this reads the clicked
+        ' row. A current cell must exist.
         GlobalVars.vpFiltreNoDossier = dgvDossiersTransit.Rows(dgvDossiersTransit.CurrentCell.RowIndex).Cells(0).Value
         ' The global is set before the modal dialog opens.
         frmFactures.ShowDialog()

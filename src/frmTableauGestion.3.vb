@@ -160,7 +160,11 @@ Partial Public Class frmTableauGestion
 
     Private Sub AfficherLesDossiersToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AfficherLesDossiersToolStripMenuItem.Click
         ' Same selection as a double-click on the status grid. It reads CurrentCell, so it acts on
-        ' the currently selected row.
+        ' the currently selected row. On the type grid, it is that grid's double-click.
+        If cmsDossiersTransit.SourceControl Is dgvTransitType Then
+            dgvTransitType_CellDoubleClick(sender, Nothing)
+            Exit Sub
+        End If
         vpFiltreTypeDossier = dgvTransitTypeStatut.Rows(dgvTransitTypeStatut.CurrentCell.RowIndex).Cells(0).Value
         vpFiltreStatutDossier = dgvTransitTypeStatut.Rows(dgvTransitTypeStatut.CurrentCell.RowIndex).Cells(3).Value
 

@@ -375,6 +375,7 @@ Partial Class frmTableauGestion
         Me.dgvTransportTypeStatut.AutoGenerateColumns = False
         Me.dgvTransportTypeStatut.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvTransportTypeStatut.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdTypeDataGridViewTextBoxColumn1, Me.LibTypeDataGridViewTextBoxColumn1, Me.LibStatutDataGridViewTextBoxColumn, Me.idStatut, Me.NombreDataGridViewTextBoxColumn1})
+        Me.dgvTransportTypeStatut.ContextMenuStrip = Me.cmDossiersTransport ' Mono shows the grid's menu on a right-click, never a column's
         Me.dgvTransportTypeStatut.DataSource = Me.VuematricedossiertransportBindingSource
         Me.dgvTransportTypeStatut.Location = New System.Drawing.Point(252, 42)
         Me.dgvTransportTypeStatut.Name = "dgvTransportTypeStatut"
@@ -453,6 +454,7 @@ Partial Class frmTableauGestion
         Me.dgvTransportType.AutoGenerateColumns = False
         Me.dgvTransportType.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvTransportType.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn6, Me.TypeDataGridViewTextBoxColumn, Me.NombreDataGridViewTextBoxColumn2})
+        Me.dgvTransportType.ContextMenuStrip = Me.cmDossiersTransport ' Mono shows the grid's menu on a right-click, never a column's
         Me.dgvTransportType.DataSource = Me.MatriceDossierTransportParTypeBindingSource
         Me.dgvTransportType.Location = New System.Drawing.Point(6, 42)
         Me.dgvTransportType.Name = "dgvTransportType"
@@ -857,6 +859,7 @@ Partial Class frmTableauGestion
         Me.dgvTransitTypeStatut.AutoGenerateColumns = False
         Me.dgvTransitTypeStatut.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvTransitTypeStatut.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdTypeDataGridViewTextBoxColumn2, Me.LibTypeDataGridViewTextBoxColumn2, Me.LibStatutDataGridViewTextBoxColumn1, Me.idStatutDossier, Me.NombreDataGridViewTextBoxColumn4})
+        Me.dgvTransitTypeStatut.ContextMenuStrip = Me.cmsDossiersTransit ' Mono shows the grid's menu on a right-click, never a column's
         Me.dgvTransitTypeStatut.DataSource = Me.MatriceDossierTransitBindingSource
         Me.dgvTransitTypeStatut.Location = New System.Drawing.Point(252, 49)
         Me.dgvTransitTypeStatut.Name = "dgvTransitTypeStatut"
@@ -927,6 +930,7 @@ Partial Class frmTableauGestion
         Me.dgvTransitType.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
         Me.dgvTransitType.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvTransitType.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.idType, Me.TypeDataGridViewTextBoxColumn1, Me.NombreDataGridViewTextBoxColumn3})
+        Me.dgvTransitType.ContextMenuStrip = Me.cmsDossiersTransit ' Mono shows the grid's menu on a right-click, never a column's
         Me.dgvTransitType.DataSource = Me.MatriceDossierTransitParTypeBindingSource
         Me.dgvTransitType.Location = New System.Drawing.Point(6, 49)
         Me.dgvTransitType.Name = "dgvTransitType"

@@ -204,8 +204,12 @@ Partial Public Class frmTableauGestion
     ''' in the other too.
     ''' </summary>
     Private Sub AfficherLesDossiersToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AfficherLesDossiersToolStripMenuItem1.Click
-        ' The menu acts on the row holding the current cell, which may not be the row the mouse
-        ' was over when the menu opened.
+        ' The menu acts on the row holding the current cell, which Mono's grid moves to the
+        ' right-clicked cell. On the type grid, it is that grid's double-click.
+        If cmDossiersTransport.SourceControl Is dgvTransportType Then
+            dgvTransportType_CellDoubleClick(sender, Nothing)
+            Exit Sub
+        End If
         vpFiltreTypeDossier = dgvTransportTypeStatut.Rows.Item(dgvTransportTypeStatut.CurrentCell.RowIndex).Cells.Item(0).Value
         vpFiltreStatutDossier = dgvTransportTypeStatut.Rows.Item(dgvTransportTypeStatut.CurrentCell.RowIndex).Cells.Item(3).Value
         If FiltreAnneeResumeT.Checked Then

@@ -86,6 +86,18 @@ Public Class DashboardTests
         GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(col, row)})
     End Sub
 
+    ' A user's right-click on a cell (the grid gets the button's down and up messages), then a
+    ' click on the item of the menu that it shows.
+    Private Shared Sub RightClick(g As DataGridView, row As Integer, col As Integer, item As ToolStripItem)
+        Dim r = g.GetCellDisplayRectangle(col, row, False)
+        Dim at = New IntPtr((r.Y + r.Height \ 2) << 16 Or (r.X + r.Width \ 2))
+        Dim wndProc = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        wndProc.Invoke(g, {Windows.Forms.Message.Create(g.Handle, &H204, New IntPtr(2), at)}) ' WM_RBUTTONDOWN
+        wndProc.Invoke(g, {Windows.Forms.Message.Create(g.Handle, &H205, IntPtr.Zero, at)}) ' WM_RBUTTONUP
+        Assert.True(item.Owner.Visible, "no menu on the right-click")
+        item.PerformClick()
+    End Sub
+
     Private Shared Function RowOf(g As DataGridView, col As Integer, value As Object) As Integer
         Return g.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(col).Value) = CStr(value)).Index
     End Function
@@ -263,10 +275,11 @@ Public Class DashboardTests
         MyProject.Forms.frmDossiersTransit = Nothing
         Dim d = MyProject.Forms.frmDossiersTransit
         d.Show()
-        d.dgvDossiersTransit.CurrentCell = d.dgvDossiersTransit.Rows(RowOf(d.dgvDossiersTransit, 0, "Z12-T1")).Cells(0)
-        Ui.Answering(DrillDown(seen), Sub() d.FactureToolStripMenuItem.PerformClick())
-        Ui.Answering(DrillDown(seen), Sub() d.DéboursToolStripMenuItem.PerformClick())
-        Ui.Answering(DrillDown(seen), Sub() d.AfficherLesDétailsDuDossierToolStripMenuItem.PerformClick())
+        Dim t1 = RowOf(d.dgvDossiersTransit, 0, "Z12-T1")
+        d.dgvDossiersTransit.CurrentCell = d.dgvDossiersTransit.Rows(1 - t1).Cells(0)
+        Ui.Answering(DrillDown(seen), Sub() RightClick(d.dgvDossiersTransit, t1, 2, d.FactureToolStripMenuItem))
+        Ui.Answering(DrillDown(seen), Sub() RightClick(d.dgvDossiersTransit, t1, 2, d.DéboursToolStripMenuItem))
+        Ui.Answering(DrillDown(seen), Sub() RightClick(d.dgvDossiersTransit, t1, 2, d.AfficherLesDétailsDuDossierToolStripMenuItem))
         Assert.False(seen.ContainsKey("error"), If(seen.ContainsKey("error"), seen("error"), ""))
         Assert.Equal("Z12F1", seen("factures"))
         Assert.Equal("Z12-T1", seen("debours"))
@@ -283,14 +296,18 @@ Public Class DashboardTests
                          lists.Add(String.Join(",", Rows(g).Where(Function(n) n.StartsWith("Z12-")).OrderBy(Function(s) s)))
                          w.Close()
                      End Sub
-        ' Cancelled transit of March 1997 through the context menu, then the per-type cell (any status).
-        f.dgvTransitTypeStatut.CurrentCell = f.dgvTransitTypeStatut.Rows(RowOf(f.dgvTransitTypeStatut, 3, 6)).Cells(1)
-        Ui.Answering(answer, Sub() f.AfficherLesDossiersToolStripMenuItem.PerformClick())
+        ' Cancelled transit of March 1997 through the menu of the right-clicked cell (not the current
+        ' one), then the per-type cell (any status) by double-click and by its menu.
+        f.dgvTransitTypeStatut.CurrentCell = f.dgvTransitTypeStatut.Rows(RowOf(f.dgvTransitTypeStatut, 3, 1)).Cells(1)
+        Ui.Answering(answer, Sub() RightClick(f.dgvTransitTypeStatut, RowOf(f.dgvTransitTypeStatut, 3, 6), 1, f.AfficherLesDossiersToolStripMenuItem))
         Ui.Answering(answer, Sub() DoubleClick(f.dgvTransitType, RowOf(f.dgvTransitType, 0, 9121), 2))
-        ' Transport: the status cell, then the per-type cell.
+        Ui.Answering(answer, Sub() RightClick(f.dgvTransitType, RowOf(f.dgvTransitType, 0, 9121), 1, f.AfficherLesDossiersToolStripMenuItem))
+        ' Transport: the status cell, then the per-type cell, each by double-click and by its menu.
         Ui.Answering(answer, Sub() DoubleClick(f.dgvTransportTypeStatut, RowOf(f.dgvTransportTypeStatut, 3, 6), 4))
+        Ui.Answering(answer, Sub() RightClick(f.dgvTransportTypeStatut, RowOf(f.dgvTransportTypeStatut, 3, 1), 2, f.AfficherLesDossiersToolStripMenuItem1))
         Ui.Answering(answer, Sub() DoubleClick(f.dgvTransportType, RowOf(f.dgvTransportType, 0, 9122), 2))
-        Assert.Equal({"Z12-T3", "Z12-T1,Z12-T2,Z12-T3", "Z12-R2", "Z12-R1,Z12-R2"}, lists.ToArray())
+        Ui.Answering(answer, Sub() RightClick(f.dgvTransportType, RowOf(f.dgvTransportType, 0, 9122), 1, f.AfficherLesDossiersToolStripMenuItem1))
+        Assert.Equal({"Z12-T3", "Z12-T1,Z12-T2,Z12-T3", "Z12-T1,Z12-T2,Z12-T3", "Z12-R2", "Z12-R1", "Z12-R1,Z12-R2", "Z12-R1,Z12-R2"}, lists.ToArray())
     End Sub
 
     <Fact>
