@@ -217,6 +217,8 @@ Namespace Microsoft.Reporting.WinForms
 
         Private Sub ClearDisplay()
             _parameters.Text = ""
+            ' Mono's TabControl takes the focus of a removed page and reads its old selected tab: move it first.
+            _pages.Focus()
             For Each page As TabPage In _pages.TabPages.Cast(Of TabPage)().ToList()
                 _pages.TabPages.Remove(page)
                 page.Dispose()

@@ -78,7 +78,11 @@ Public Class ConsultationTests
                                  .Rows = DirectCast(viewer.LocalReport.DataSources.Single(Function(d) d.Name = "DockerDataSet").Value, DataTable),
                                  .Parameters = viewer.Controls("txtParameters").Text}
         ' The viewer's grid shows every row of the data source.
-        Assert.Equal(s.Rows.Rows.Count, DirectCast(viewer.Controls("tabDataSources"), TabControl).TabPages(0).Controls.OfType(Of DataGridView)().Single().Rows.Count)
+        Dim grid = DirectCast(viewer.Controls("tabDataSources"), TabControl).TabPages(0).Controls.OfType(Of DataGridView)().Single()
+        Assert.Equal(s.Rows.Rows.Count, grid.Rows.Count)
+        ' A click in a cell, then the window is closed as the user does.
+        grid.Focus()
+        grid.CurrentCell = grid.Rows(0).Cells(0)
         f.Close()
         Return s
     End Function
