@@ -272,6 +272,8 @@ Partial Public Class frmTableauGestion
         Me.Controls.Clear()
         ' A new binding context, so that the rebuilt lists and grids bind to their new sources.
         Me.BindingContext = Nothing
+        ' InitializeComponent adds the rebuilt controls to the form once their BindingSources are
+        ' initialized: on a shown form, Mono binds a grid's columns when the grid is added.
         InitializeComponent()
         frmTableauGestion_Load(Nothing, Nothing)
 

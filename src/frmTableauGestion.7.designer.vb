@@ -606,8 +606,6 @@ Partial Class frmTableauGestion
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1108, 619)
-        Me.Controls.Add(Me.tcTBG)
-        Me.Controls.Add(Me.GroupBox1)
         Me.HelpButton = True
         Me.Name = "frmTableauGestion"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
@@ -795,6 +793,8 @@ Partial Class frmTableauGestion
         CType(Me.VueDossierStatutBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DossierConsManuBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.VuelstDossierTransitFactureBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Controls.Add(Me.tcTBG)
+        Me.Controls.Add(Me.GroupBox1)
         Me.ResumeLayout(False)
 
     End Sub

@@ -71,13 +71,13 @@ Public Class DashboardTests
     End Function
 
     Private Shared Function Rows(g As DataGridView, Optional col As Integer = 0) As List(Of String)
-        Return g.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(col).Value)).ToList()
+        Return g.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(col).FormattedValue)).ToList()
     End Function
 
-    ' The figure in column col of the first row whose cells match the given values.
+    ' The figure shown in column col of the first row whose cells match the given values.
     Private Shared Function Cell(g As DataGridView, col As Integer, ParamArray match() As Object) As Object
         Dim row = g.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) Not r.IsNewRow AndAlso Enumerable.Range(0, match.Length \ 2).All(Function(i) CStr(r.Cells(CInt(match(2 * i))).Value) = CStr(match(2 * i + 1))))
-        Return If(row Is Nothing, Nothing, row.Cells(col).Value)
+        Return If(row Is Nothing, Nothing, row.Cells(col).FormattedValue)
     End Function
 
     ' A user's double-click on a cell: its first click makes the cell current, then the grid raises CellDoubleClick.
@@ -149,9 +149,9 @@ Public Class DashboardTests
         ' The screen is rebuilt on the current month; back to March 1997 on the new controls.
         f.cbAnneeResume.SelectedValue = Annee
         f.cbMoisResume.SelectedValue = 3
-        ' Read through the bound rows: under Mono the rebuilt grid may order its columns otherwise.
-        Assert.Contains(f.dgvTransitTypeStatut.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, DataRowView)),
-                        Function(v) v IsNot Nothing AndAlso CInt(v("idType")) = 9121 AndAlso CInt(v("idStatutDossier")) = 1 AndAlso CInt(v("Nombre")) = 3)
+        Assert.Equal("3", CStr(Cell(f.dgvTransitTypeStatut, 4, 0, 9121, 3, 1)))
+        Assert.Contains("Z12-T1", Rows(f.dgvDTET))
+        Assert.Contains("DETAC", Rows(f.dgvIndParametres, 1))
         Assert.Equal(0, f.tcTBG.SelectedIndex)
     End Sub
 
