@@ -74,7 +74,7 @@ Partial Class frmTableauGestion
         Me.dgvDTpNF.ReadOnly = True
         Me.dgvDTpNF.RowHeadersWidth = 35
         Me.dgvDTpNF.RowTemplate.DefaultCellStyle.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.dgvDTpNF.RowTemplate.Height = 15
+        Me.dgvDTpNF.RowTemplate.Height = 16
         Me.dgvDTpNF.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.dgvDTpNF.Size = New System.Drawing.Size(382, 64)
         Me.dgvDTpNF.TabIndex = 3
@@ -567,7 +567,7 @@ Partial Class frmTableauGestion
         Me.dgvDTET.ReadOnly = True
         Me.dgvDTET.RowHeadersWidth = 35
         Me.dgvDTET.RowTemplate.DefaultCellStyle.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.dgvDTET.RowTemplate.Height = 15
+        Me.dgvDTET.RowTemplate.Height = 16
         Me.dgvDTET.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.dgvDTET.Size = New System.Drawing.Size(382, 64)
         Me.dgvDTET.TabIndex = 3
@@ -657,7 +657,7 @@ Partial Class frmTableauGestion
         Me.dgvDTNF.ReadOnly = True
         Me.dgvDTNF.RowHeadersWidth = 35
         Me.dgvDTNF.RowTemplate.DefaultCellStyle.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.dgvDTNF.RowTemplate.Height = 15
+        Me.dgvDTNF.RowTemplate.Height = 16
         Me.dgvDTNF.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.dgvDTNF.Size = New System.Drawing.Size(382, 64)
         Me.dgvDTNF.TabIndex = 0

@@ -223,7 +223,7 @@ Partial Class frmTableauGestion
         Me.dgvIndParametres.Name = "dgvIndParametres"
         Me.dgvIndParametres.RowHeadersWidth = 20
         Me.dgvIndParametres.RowTemplate.DefaultCellStyle.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.dgvIndParametres.RowTemplate.Height = 15
+        Me.dgvIndParametres.RowTemplate.Height = 16
         Me.dgvIndParametres.Size = New System.Drawing.Size(174, 106)
         Me.dgvIndParametres.TabIndex = 4
         '

@@ -80,6 +80,15 @@ Public Class DashboardTests
         Return If(row Is Nothing, Nothing, row.Cells(col).FormattedValue)
     End Function
 
+    ' The colours painted inside a cell: one while it shows no text.
+    Private Shared Function Colours(g As DataGridView, row As Integer, col As Integer) As Integer
+        Dim r = g.GetCellDisplayRectangle(col, row, False)
+        Using b As New Drawing.Bitmap(g.Width, g.Height)
+            g.DrawToBitmap(b, New Drawing.Rectangle(0, 0, g.Width, g.Height))
+            Return (From x In Enumerable.Range(r.X + 2, r.Width - 4) From y In Enumerable.Range(r.Y + 2, r.Height - 4) Select b.GetPixel(x, y)).Distinct().Count()
+        End Using
+    End Function
+
     ' A user's double-click on a cell: its first click makes the cell current, then the grid raises CellDoubleClick.
     Private Shared Sub DoubleClick(g As DataGridView, row As Integer, col As Integer)
         g.CurrentCell = g.Rows(row).Cells(col)
@@ -220,6 +229,16 @@ Public Class DashboardTests
         Assert.Equal({"Z12-R1"}, transportEnCours.Where(Function(n) n.StartsWith("Z12-")).ToArray())
         Assert.Equal({"Z12-R1"}, transportNonFactures.Where(Function(n) n.StartsWith("Z12-")).ToArray())
         Assert.StartsWith(f.dgvDTNF.RowCount & " dossiers transit non facturés 30 jours", f.libDTNF.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Alert_and_parameter_rows_show_their_text()
+        Dim f = Dashboard()
+        For Each g In {f.dgvDTNF, f.dgvDTET, f.dgvDTpNF, f.dgvIndParametres}
+            Dim col = g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index
+            Assert.NotEqual("", CStr(g.Rows(0).Cells(col).FormattedValue))
+            Assert.True(Colours(g, 0, col) > 1, g.Name & " shows no text")
+        Next
     End Sub
 
     ' Answers the drill-down windows: records what each shows, goes one level further, closes.
