@@ -90,6 +90,9 @@ Partial Public Class frmTableauGestion
         Me.FiltreMoisResume.Checked = True
 
         Me.cbTransitAnnee.SelectedValue = Date.Now.Year
+        ' The Débours year shares its list with the Résumé years. Windows shows it on the list's
+        ' current row, the year set above; Mono leaves it unselected once the list is filled.
+        Me.cbOpCaisseAnnee.SelectedIndex = Me.DossierDeboursAnneesBindingSource.Position
         ' Setting these checkboxes and combos raises their CheckedChanged or SelectedIndexChanged
         ' handlers whenever the value actually changes. Each line here can therefore reload
         ' Piece_Caisse through AppliquerFiltre.

@@ -42,7 +42,8 @@ Public Class DashboardListsTests
         Ui.Sql("INSERT INTO Facture_Detail (IDFacture, NoLigne, Designation, PrixUnitaire, Quantite, idUnite, Total) VALUES ('F13-2', 1, 'D13 Fret', 300, 1, 1, 300), ('F13-2', 2, 'D13 Manutention', 100, 2, 1, 200)")
         Ui.Sql("INSERT INTO Dossier_Debours (idPiece, NoDossier, Date, mntDebours, Identifiant, aRefacturer, idTypePiece, dteCreation, dtePaiement) VALUES " &
                "(UUID(), 'D13-T1', '2013-03-11', 500, 1, 'Oui', 1301, '2013-03-11', '2013-03-11'), (UUID(), 'D13-T1', '2013-03-12', 200, 2, 'Non', 1302, '2013-03-12', '2013-03-12'), " &
-               "(UUID(), 'D13-T3', '2013-04-06', 100, 3, 'Oui', 1301, '2013-04-06', '2013-04-06'), (UUID(), 'D13-C1', '2013-03-21', 50, 4, 'Non', 1301, '2013-03-21', NULL)")
+               "(UUID(), 'D13-T3', '2013-04-06', 100, 3, 'Oui', 1301, '2013-04-06', '2013-04-06'), (UUID(), 'D13-C1', '2013-03-21', 50, 4, 'Non', 1301, '2013-03-21', NULL), " &
+               "('00000000-0000-0000-0000-000000001301', 'D13-X1', @p0, 80, 5, 'Non', 1302, @p0, @p0)", Date.Today)
         Ui.Sql("INSERT INTO DossierTransit_Prestation (NoDossier, NoSeq, idArticle, mntGNF) VALUES ('D13-T1', 1, 1, 1000)")
         Ui.Sql("INSERT INTO DossierConsManu_Prestation (NoDossier, NoSeq, idArticle, mntGNF) VALUES ('D13-C1', 1, 1, 400)")
         Ui.Sql("INSERT INTO caTransaction (idTransaction, idCaisse, dteJournal, TypeTransaction, op_Motif, op_Montant, idDevise) VALUES " &
@@ -175,6 +176,11 @@ Public Class DashboardListsTests
 
     <Fact>
     Public Sub Debours_tab_sums_by_type_year_month_and_opens_the_list()
+        ' It opens on this year and month, with today's disbursement (whose id puts this year first
+        ' in the list of years).
+        Assert.Equal(CStr(Date.Today.Year), Dash.cbOpCaisseAnnee.Text)
+        Assert.Equal(80D.ToString("N2"), CStr(Dash.dgvDebours.Rows(RowOf(Dash.dgvDebours, "D13 Reçu")).Cells(4).FormattedValue))
+        Assert.NotEqual("Total: (0)", Dash.lblMntDebours.Text)
         Dash.cbOpCaisseType.SelectedValue = 1301
         Dash.cbOpCaisseAnnee.SelectedValue = 2013
         Dash.cbOpCaisseMois.SelectedValue = 3
