@@ -110,6 +110,10 @@ Partial Public Class frmTableauGestion
         ' start date.
         Me.dteDebut.Value = DateAdd(DateInterval.Month, -1, Today.Date)
         Me.dteFin.Value = Today.Date
+        ' Mono lays out a toolbar's text box at the width of its text, none while it is empty: the
+        ' search boxes keep the width they are drawn with.
+        Me.BindingNavigatorRechDos.TextBox.MinimumSize = New Size(90, 0)
+        Me.BindingNavigatorRechFact.TextBox.MinimumSize = New Size(90, 0)
 
         Me.dteDebutJrn.Value = DateAdd(DateInterval.Month, -1, Today.Date)
         Me.dteFinJrn.Value = Today.Date

@@ -235,10 +235,12 @@ Public Class DashboardListsTests
         Dash.BindingNavigatorFiltrerFacture.PerformClick()
         Assert.Equal("F13-1", Mine(Dash.dgvComptaFactures, "idFacture"))
         Dash.BindingNavigatorRechDos.Text = "D13-C1"
+        Assert.Equal("90 D13-C1", Dash.BindingNavigatorRechDos.Width & " " & Dash.BindingNavigatorRechDos.Text)
         Dash.BindingNavigatorBtnRechDos.PerformClick()
         Assert.Equal("D13-C1", Mine(Dash.dgvComptaDossiers))
         Assert.Equal("F13-3", Mine(Dash.dgvComptaFactures, "idFacture"))
         Dash.BindingNavigatorRechFact.Text = "F13-2"
+        Assert.Equal("90 F13-2", Dash.BindingNavigatorRechFact.Width & " " & Dash.BindingNavigatorRechFact.Text)
         Dash.BindingNavigatorBtnRechFact.PerformClick()
         Assert.Equal("F13-2", Mine(Dash.dgvComptaFactures, "idFacture"))
         Assert.Equal("D13-T2", Mine(Dash.dgvComptaDossiers))
