@@ -240,9 +240,12 @@ Namespace DockerDataSetTableAdapters
             Me._commandCollection(5) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(5).Connection = Me.Connection
             Me._commandCollection(5).CommandText = "SELECT NoDossier, matricule, Nom, Prenoms, SUM(HN) AS HresN, SUM(H30) AS HreS30, "& _ 
-                "SUM(H60) AS HreS60, SUM(H100) AS HreS100, Permanent, SUM(mntHN) AS mntHN, SUM(mn"& _ 
-                "tHS30) AS mntHS30, SUM(mntHS60) AS mntHS60, SUM(mntHS100) AS mntHS100, SUM(mntHN"& _ 
-                ") + SUM(mntHS30) + SUM(mntHS60) + SUM(mntHS100) AS TotalDocker   FROM vue_docker"& _ 
+                "SUM(H60) AS HreS60, SUM(H60plus20) AS HreS60plus20, SUM(H100) AS HreS100, SUM(H1"& _ 
+                "00plus20) AS HreS100plus20, Permanent, SUM(mntHN) AS mntHN, SUM(mntHS30) AS mntH"& _ 
+                "S30, SUM(mntHS60) AS mntHS60, SUM(mntHS60plus20) AS mntHS60plus20, SUM(mntHS100)"& _ 
+                " AS mntHS100, SUM(mntHS100plus20) AS mntHS100plus20, SUM(mntHN) + SUM(mntHS30) +"& _ 
+                " SUM(mntHS60) + SUM(mntHS100)+ SUM(mntHS60plus20) + SUM(mntHS100plus20) AS TotalD"& _ 
+                "ocker   FROM vue_docker"& _ 
                 "_personnel_heures "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE NoDossier=@Dossier And dteBordereau "& _ 
                 "BETWEEN @dteDebut and  @dteFin AND Permanent = 'Oui'"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"GROUP BY"& _ 
                 " NoDossier, Matricule,Nom, Prenoms, Permanent"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY NoDossie"& _ 

@@ -349,6 +349,9 @@ Public Class ConsultationTests
         Assert.Equal("C111=20200", Totals(s.Rows))
         Assert.Contains("Dossier = DC11-A", s.Parameters)
         Assert.Contains("Occasionnel = False", s.Parameters)
+        ' Hours at +60% +20% count in a permanent worker's total too.
+        Ui.Sql("UPDATE docker_BordereauDetail SET nbHeures60plus20 = 1 WHERE idBordereau = 11102")
+        Assert.Equal("C111=22000", Totals(Print(etat.btnAfficher).Rows))
         etat.rbOccasionnel.Checked = True
         Assert.Equal("C112=16000", Totals(Print(etat.btnAfficher).Rows))
         ' No dossier and no ship: every slip of the period, one line per slip and worker.
