@@ -4,7 +4,7 @@ Imports System.Data.SqlClient
 Module GolbalsProcs
 
     'Procédure chiffrée qui permet de saisir que va chiffre
-    Sub Chiffre(ByVal KeyAscii As Integer)
+    Sub Chiffre(ByRef KeyAscii As Integer)
         If (KeyAscii >= 48 And KeyAscii <= 57) Or KeyAscii = 8 Then
         Else
             KeyAscii = 0
@@ -32,6 +32,7 @@ Module GolbalsProcs
                 value = .ExecuteScalar
             End If
         End With
+        FermerConnexion()
         Return value
     End Function
 
@@ -103,6 +104,7 @@ Module GolbalsProcs
                 Valeur = .ExecuteScalar.ToString
             End If
         End With
+        FermerConnexion()
         Return (Valeur)
     End Function
 
@@ -261,7 +263,7 @@ Module GolbalsProcs
                             If ctrl1.Tag = "10" Then
                                 'si c'est une date
                                 If TypeOf ctrl1 Is DateTimePicker Then
-                                    If IsDate(ctrl1) Then
+                                    If IsDate(ctrl1.Text) Then
                                         blnFlag = False
                                     Else
                                         MsgBox("Vous devez impérativement renseigner tous les champs obligatoires !", MsgBoxStyle.Exclamation, "Champs obligatoires")
@@ -283,7 +285,7 @@ Module GolbalsProcs
 
                 If ctrl.Tag = 10 Then
                     If TypeOf ctrl Is DateTimePicker Then
-                        If IsDate(ctrl) Then
+                        If IsDate(ctrl.Text) Then
                             blnFlag = False
                         Else
                             MsgBox("Vous devez impérativement renseigner tous les champs obligatoires !", MsgBoxStyle.Exclamation, "Champs obligatoires")
@@ -396,7 +398,7 @@ Module GolbalsProcs
         rs = cmd.ExecuteReader
         rs.Read()
 
-        If IsDBNull(rs) = True Then
+        If Not rs.HasRows Then
             ValParam = ""
         Else
             ValParam = rs.Item("ValeurParam")
@@ -719,7 +721,7 @@ Module GolbalsProcs
 
                 Case 12
 
-                    If compteur = 1 Then
+                    If compteur = 1 And Val(var) <> 0 Then
                         If var_valeur >= 2000 Then
                             t_chaine = t_chaine & " Millions "
                         End If
@@ -729,7 +731,7 @@ Module GolbalsProcs
                         End If
                     End If
 
-                    If compteur = 2 Then
+                    If compteur = 2 And Val(var) <> 0 Then
                         If var_valeur >= 2000 Then
                             t_chaine = t_chaine & " Mille "
                         End If
