@@ -191,7 +191,7 @@ Namespace dbfentelinDataSetTableAdapters
             Me._commandCollection(5).Connection = Me.Connection
             Me._commandCollection(5).CommandText = "Select f.idTypeFacture, tf.libTypeFacture, Count(*) AS Nombre"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"From DossierTransit"& _ 
                 " dt "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&Global.Microsoft.VisualBasic.ChrW(9)&"INNER JOIN Facture f ON dt.NoDossier = f.NoDossier "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&Global.Microsoft.VisualBasic.ChrW(9)&"i"& _ 
-                "NNER JOIN TypeFacture tf ON f.idTypeFacture = tf.idTypeFacture "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE YEAR(dt.DateReceptionDoc)=@Annee"& _ 
+                "NNER JOIN TypeFacture tf ON f.idTypeFacture = tf.idTypeFacture "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE YEAR(f.DateFacture)=@Annee"& _ 
                 " AND dt.idType=@Type"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"GROUP BY f.idTypeFacture,  tf.libTypeFacture"
             Me._commandCollection(5).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Annee", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
