@@ -96,13 +96,21 @@ Partial Public Class frmDocker_Bordereau
             Me.Docker_BordereauEquipeTableAdapter.FillByNoBordereau(Me.DockerDataSet.docker_BordereauEquipe, 0)
         Else
             ' This handler runs on every keystroke, so typing "123" reloads teams and workers for
-            ' slips 1, 12 and 123 in turn. CInt throws on text that is not a whole number, such as
-            ' "12a", and nothing here catches it.
-            Me.Docker_BordereauDetailTableAdapter.FillByNoBordereau(DockerDataSet1.docker_BordereauDetail, CInt(txtNoBordereau.Text))
-            Me.Docker_BordereauEquipeTableAdapter.FillByNoBordereau(Me.DockerDataSet.docker_BordereauEquipe, CInt(txtNoBordereau.Text))
+            ' slips 1, 12 and 123 in turn. Text that CInt cannot convert, such as "12a", leaves
+            ' the grids as they are.
+            Dim noBordereau As Integer
+            Try
+                noBordereau = CInt(txtNoBordereau.Text)
+            Catch ex As InvalidCastException
+                Return
+            Catch ex As OverflowException
+                Return
+            End Try
+            Me.Docker_BordereauDetailTableAdapter.FillByNoBordereau(DockerDataSet1.docker_BordereauDetail, noBordereau)
+            Me.Docker_BordereauEquipeTableAdapter.FillByNoBordereau(Me.DockerDataSet.docker_BordereauEquipe, noBordereau)
             ' A team typed in the grid belongs to this slip, also where the grid adds its row before
             ' the cell is in edit mode (Mono).
-            Me.DockerDataSet.docker_BordereauEquipe.idBordereauColumn.DefaultValue = CInt(txtNoBordereau.Text)
+            Me.DockerDataSet.docker_BordereauEquipe.idBordereauColumn.DefaultValue = noBordereau
 
             TraitementJournee()
 

@@ -88,6 +88,8 @@ Public Class BordereauTests
         Dim f = Open(9910)
         f.BindingNavigatorAddNewItem.PerformClick()
         Fill(f.cbEntreprise, 9901)
+        ' A slip of the finger ("99a") is typed over, as a user does.
+        Fill(f.txtNoBordereau, "99a")
         Fill(f.txtNoBordereau, "9911")
         Fill(f.txtNoDossier, "SLIP9-D1")
         Fill(f.cbCategorie, 9901)
