@@ -461,7 +461,7 @@ Partial Public Class frmDocker_Bordereau
     End Sub
 
     Private Sub bnPersonnelSupp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnPersonnelSupp.Click
-        If Not (Me.Validate()) OrElse (Me.DockerBordereauDetailBindingSource Is Nothing) Then Return
+        If Not (Me.Validate()) OrElse (Me.DockerBordereauDetailBindingSource Is Nothing) OrElse (dgvPersonnel.CurrentCell Is Nothing) Then Return
 
         If MsgBox("Confirmez-vous la suppression de ce enregistrement?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 
@@ -490,7 +490,7 @@ Partial Public Class frmDocker_Bordereau
     End Sub
 
     Private Sub ToolStripButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton11.Click
-        If Not (Me.Validate()) OrElse (Me.DockerBordereauDetailBindingSource Is Nothing) Then Return
+        If Not (Me.Validate()) OrElse (Me.DockerBordereauDetailBindingSource Is Nothing) OrElse (dgvEquipes.CurrentCell Is Nothing) Then Return
 
         If MsgBox("Confirmez-vous la suppression de ce enregistrement?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 
