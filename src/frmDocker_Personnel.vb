@@ -43,6 +43,7 @@ Public Class frmDocker_Personnel
     Private Sub BindingNavigatorRechercher_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorRechercher.Click
         Try
             Dim intno As String = InputBox("Numéro Matricule: ", "Recherche par matricule")
+            If intno = "" Then Exit Sub
             txtNoMatricule.Text = intno
 
             ' Pads the entry with leading zeros to four characters, so "42" becomes "0042"; longer

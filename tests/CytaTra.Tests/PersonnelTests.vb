@@ -153,13 +153,17 @@ Public Class PersonnelTests
 
     <Fact>
     Public Sub The_worker_form_finds_a_padded_matricule_and_deletes_it()
-        Dim found As String = Nothing
+        Dim found As String = Nothing, cancelled As Integer
         OnWorker(Sub(w)
+                     ' An empty entry, as Annuler gives, leaves the worker shown.
+                     w.BindingNavigatorRechercher.PerformClick()
+                     cancelled = w.DockerPersonnelBindingSource.Count
                      w.BindingNavigatorRechercher.PerformClick()
                      found = w.txtMatricule.Text & "|" & w.txtNom.Text & "|" & w.DockerPersonnelBindingSource.Count
                      w.BindingNavigatorDeleteItem.PerformClick()
                      w.BindingNavigatorEnregistrer.PerformClick()
-                 End Sub, {"711"})
+                 End Sub, {"", "711"})
+        Assert.Equal(1, cancelled)
         Assert.Equal("0711|YAO|1", found)
         Assert.Equal(0, CInt(Ui.Sql("SELECT COUNT(*) FROM docker_Personnel WHERE Matricule = '0711'")))
         Assert.Equal(1, CInt(Ui.Sql("SELECT COUNT(*) FROM docker_Personnel WHERE Matricule = '0710'")))
