@@ -9,9 +9,9 @@ Public Class frmImpEtatSalaire
         Dim Permanent As Boolean
         Dim Nonpermanent As Boolean
 
-        ' With this in force, a failing step never stops the routine: the next statement runs, so
-        ' frmImpression still opens even when a fill or a parameter call raised an error.
-        On Error Resume Next
+        ' A failing step stops the routine and jumps to ErreurAffichage, so frmImpression does not
+        ' open when a fill or a parameter call raised an error.
+        On Error GoTo ErreurAffichage
 
         Cursor.Current = Cursors.WaitCursor
 
@@ -54,6 +54,9 @@ Public Class frmImpEtatSalaire
 
         'Instanciation du Dataset et du Tableau
         Dim DockerDataSet As New DockerDataSet
+        ' The dossier and ship queries select no idBordereau, part of the table's key: their rows
+        ' are loaded without the key check, so that only a real failure stops the statement.
+        DockerDataSet.EnforceConstraints = False
         Dim vue_rpt_docker_personnel_heuresTableAdapter As New DockerDataSetTableAdapters.vue_rpt_docker_personnel_heuresTableAdapter
 
         'Si un numéro dossier a été entré
@@ -149,6 +152,11 @@ Public Class frmImpEtatSalaire
         ' The cursor is restored before ShowDialog, which blocks until the report window closes.
         Cursor.Current = Cursors.Default
         frmImpression.ShowDialog()
+        Exit Sub
+
+ErreurAffichage:
+        Cursor.Current = Cursors.Default
+        MsgBox("Erreur lors de la préparation de l'état : " & Err.Description, MsgBoxStyle.Critical)
     End Sub
 
     Private Sub btnFermer_Click(sender As Object, e As EventArgs) Handles btnFermer.Click
