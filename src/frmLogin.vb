@@ -106,6 +106,8 @@ Public Class frmLogin
                     If IsDBNull(lrd("MotPasse")) Then
                         Cursor.Current = Cursors.Default
                         MsgBox("Vous ne pouvez pas accéder au système.  Vérifier votre nom de connection ou votre mot de passe.", MsgBoxStyle.Exclamation, Title:="Test du mot de passe de l'utilisateur")
+                        lrd.Close()
+                        GolbalsProcs.FermerConnexion()
                         Exit Sub
                     Else
                         strCurrentPwd = lrd("MotPasse")
@@ -119,7 +121,7 @@ Public Class frmLogin
                             End If
                             lrd.Close()
                         Else
-                            Cursor.Current = Cursors.WaitCursor
+                            Cursor.Current = Cursors.Default
                             MsgBox("Vous ne pouvez pas accéder au système.  Vérifier votre nom de connection ou votre mot de passe.", MsgBoxStyle.Exclamation, Title:="Test du mot de passe de l'utilisateur")
                             Compteur += 1
                             If Compteur = 3 Then
@@ -139,6 +141,8 @@ Public Class frmLogin
                 Else
                     Cursor.Current = Cursors.Default
                     MsgBox("Vous ne pouvez pas accéder au système.  Vérifier votre nom de connection ou votre mot de passe.", MsgBoxStyle.Exclamation, Title:="Test du mot de passe de l'utilisateur")
+                    lrd.Close()
+                    GolbalsProcs.FermerConnexion()
                     Exit Sub
                 End If
 
