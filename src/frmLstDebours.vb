@@ -8,7 +8,7 @@ Public Class frmLstDebours
     Private Sub frmLstDebours_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 
-        If vpFiltreTypeDossier = 0 Then
+        If vpFiltreTypeDossier = 0 AndAlso vpFiltreNoDossier = "" Then
             Vue_lstDossier_DeboursTableAdapter.Fill(DbfentelinDataSet.Vue_lstDossier_Debours)
 
         Else
