@@ -9,6 +9,8 @@ Public Class frmLstPersonnel
 
             System.Windows.Forms.Cursor.Current = Cursors.Default
         Catch ex As Exception
+            System.Windows.Forms.Cursor.Current = Cursors.Default
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
