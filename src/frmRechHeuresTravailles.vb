@@ -16,17 +16,23 @@ Public Class frmRechHeuresTravailles
 
         'Vérification si entrée directe du nums bordereau
         If txtNoBordereau.Text <> "" Then
+            Dim noBordereau As Integer
+            If Not Integer.TryParse(txtNoBordereau.Text, noBordereau) Then
+                Cursor.Current = Cursors.Default
+                Exit Sub
+            End If
+            frmLstPersonnel.btnImporterExcel.Visible = False
             If rbPermanent.Checked Then
-                frmLstPersonnel.Vue_docker_personnel_heuresTableAdapter.FillByBordereauPermanent(frmLstPersonnel.DockerDataSet.vue_docker_personnel_heures, CType(txtNoBordereau.Text, Integer))
+                frmLstPersonnel.Vue_docker_personnel_heuresTableAdapter.FillByBordereauPermanent(frmLstPersonnel.DockerDataSet.vue_docker_personnel_heures, noBordereau)
             ElseIf rbOccasionnel.Checked Then
-                frmLstPersonnel.Vue_docker_personnel_heuresTableAdapter.FillByBordereauOccasionnel(frmLstPersonnel.DockerDataSet.vue_docker_personnel_heures, CType(txtNoBordereau.Text, Integer))
+                frmLstPersonnel.Vue_docker_personnel_heuresTableAdapter.FillByBordereauOccasionnel(frmLstPersonnel.DockerDataSet.vue_docker_personnel_heures, noBordereau)
             Else
-                frmLstPersonnel.Vue_docker_personnel_heuresTableAdapter.FillByBordereau(frmLstPersonnel.DockerDataSet.vue_docker_personnel_heures, CType(txtNoBordereau.Text, Integer))
+                frmLstPersonnel.Vue_docker_personnel_heuresTableAdapter.FillByBordereau(frmLstPersonnel.DockerDataSet.vue_docker_personnel_heures, noBordereau)
             End If
 
         ElseIf txtMatricule.Text <> "" And cbNavire.Text <> "" And dteDebut.Checked = True And dteFin.Checked = True Then
-            ' The export button is shown only for employee-number searches. Nothing here hides it
-            ' again for the other searches.
+            ' The export button is shown only for employee-number searches. The other searches
+            ' hide it again.
             frmLstPersonnel.btnImporterExcel.Visible = True
 
             frmLstPersonnel.Vue_docker_personnel_heuresTableAdapter.FillByDateNavireMatricule(frmLstPersonnel.DockerDataSet.vue_docker_personnel_heures, dteDebut.Value, dteFin.Value, cbNavire.SelectedValue, txtMatricule.Text)
@@ -43,6 +49,7 @@ Public Class frmRechHeuresTravailles
             frmLstPersonnel.Vue_docker_personnel_heuresTableAdapter.FillByMatricule(frmLstPersonnel.DockerDataSet.vue_docker_personnel_heures, txtMatricule.Text)
 
         ElseIf cbNavire.Text <> "" And dteDebut.Checked = True And dteFin.Checked = True Then
+            frmLstPersonnel.btnImporterExcel.Visible = False
             If rbPermanent.Checked Then
                 frmLstPersonnel.Vue_docker_personnel_heuresTableAdapter.FillByDateNavirePermanent(frmLstPersonnel.DockerDataSet.vue_docker_personnel_heures, dteDebut.Value, dteFin.Value, cbNavire.SelectedValue)
             ElseIf rbOccasionnel.Checked Then
@@ -52,6 +59,7 @@ Public Class frmRechHeuresTravailles
             End If
 
         ElseIf dteDebut.Checked = True And dteFin.Checked = True Then
+            frmLstPersonnel.btnImporterExcel.Visible = False
             If rbPermanent.Checked Then
                 frmLstPersonnel.Vue_docker_personnel_heuresTableAdapter.FillByDatePermanent(frmLstPersonnel.DockerDataSet.vue_docker_personnel_heures, dteDebut.Value, dteFin.Value)
             ElseIf rbOccasionnel.Checked Then
