@@ -19,7 +19,8 @@ Public Class frmRechNavire
     Private Sub dgvNavire_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvNavire.CellDoubleClick
         ' Cells(0) is the idNav column; user column reordering changes only DisplayIndex, so this
         ' stays valid.
-        frmDocker_Bordereau.cbNavire.SelectedValue = dgvNavire.Rows(dgvNavire.CurrentCell.RowIndex).Cells(0).Value
+        If e.RowIndex < 0 Then Exit Sub
+        frmDocker_Bordereau.cbNavire.SelectedValue = dgvNavire.Rows(e.RowIndex).Cells(0).Value
         Me.Close()
     End Sub
 
