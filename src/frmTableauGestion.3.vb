@@ -218,7 +218,7 @@ Partial Public Class frmTableauGestion
     Private Sub ToolStripButton25_Click(sender As Object, e As EventArgs) Handles ToolStripButton25.Click
         Dim factureReportDataSource As New ReportDataSource
         Dim fileName As String = "rptFacture.rdlc"
-        Dim reportPath As String = "C:\Users\telbefen\Documents\Visual Studio 2012\Projects\CytaTra\CytaTra\"
+        Dim reportPath As String = GolbalsProcs.ValParam("REP_RAPPORTS")
         ' Path.Combine joins the folder and file name without doubling the trailing separator.
         Dim report = Path.Combine(reportPath, fileName)
 
