@@ -167,7 +167,9 @@ Partial Public Class frmTableauGestion
 
         ' Column 2 of the file grid holds the file number. Moving that column changes what is read
         ' here.
-        NoDossier = CStr(Me.dgvComptaDossiers.Rows(dgvComptaDossiers.CurrentCell.RowIndex).Cells(2).Value)
+        If dgvComptaDossiers.CurrentCell IsNot Nothing Then
+            NoDossier = CStr(Me.dgvComptaDossiers.Rows(dgvComptaDossiers.CurrentCell.RowIndex).Cells(2).Value)
+        End If
 
         If NoDossier <> "" Then
             ' Keeps the period but narrows the list to this file. The invoice grid is not
