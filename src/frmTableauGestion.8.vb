@@ -151,7 +151,7 @@ Partial Public Class frmTableauGestion
 
         ' Column 0 of the invoice grid holds the invoice number and column 1 the dossier number;
         ' the code here and below relies on that column order.
-        vNoFacture = dgvComptaFactures.Rows(Me.dgvComptaFactures.CurrentCell.RowIndex).Cells(0).Value
+        If Me.dgvComptaFactures.CurrentCell IsNot Nothing Then vNoFacture = dgvComptaFactures.Rows(Me.dgvComptaFactures.CurrentCell.RowIndex).Cells(0).Value
 
         ' An empty number leaves the grid and indicators unchanged.
         If Not vNoFacture = "" Then
@@ -207,7 +207,7 @@ Partial Public Class frmTableauGestion
             AfficherMatriceFacture(NoFacture)
         End If
         'ou par dossier de la facture
-        vNoDossier = dgvComptaFactures.Rows(Me.dgvComptaFactures.CurrentCell.RowIndex).Cells(1).Value
+        If Me.dgvComptaFactures.CurrentCell IsNot Nothing Then vNoDossier = dgvComptaFactures.Rows(Me.dgvComptaFactures.CurrentCell.RowIndex).Cells(1).Value
         If Not vNoDossier = "" Then
             Me.Vue_DossiersClientsTableAdapter.FillByNoDossier(Me.DbfentelinDataSet.vue_DossiersClients, vNoDossier)
             AfficherIndicateurs(vNoDossier)
