@@ -22,6 +22,7 @@ Public Class frmDockerDossierResume
 
         Try
             Dim res As String = InputBox("Saisir le numéro de dossier: ", "Recherche par dossier", "", -1, -1)
+            If res = "" Then Exit Sub
 
             ' The wait cursor is set again because the input dialog's message loop resets it.
             Cursor.Current = Cursors.WaitCursor

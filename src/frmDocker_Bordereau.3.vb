@@ -535,9 +535,9 @@ Partial Public Class frmDocker_Bordereau
 
         Try
 
-            ' InputBox returns an empty string when cancelled, and that empty string is still
-            ' passed to the search.
+            ' InputBox returns an empty string when cancelled: the list is then left as it is.
             v_recherche = InputBox("Numéro du bordereau: ", "Recherche par bordereau")
+            If v_recherche = "" Then Exit Sub
 
             Docker_BordereauTableAdapter.FillByBordereau(Me.DockerDataSet.docker_Bordereau, v_recherche)
 

@@ -9,6 +9,7 @@ Public Class frmDocker_Personnel_Liste
         Cursor.Current = Cursors.WaitCursor
         Try
             Dim varNoMat As String = InputBox("Saisir le numéro de matricule: ", "Recherche par matricule", "")
+            If varNoMat = "" Then Exit Sub
 
             Cursor.Current = Cursors.WaitCursor
 
