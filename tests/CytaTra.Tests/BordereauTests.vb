@@ -1,4 +1,4 @@
-' Issue 9: dock-worker work slips (Traitement > Gestion des dockers), their worker lines, teams,
+' Dock-worker work slips (Traitement > Gestion des dockers), their worker lines, teams,
 ' the ship search, and the hour rules (NbHeures, EmpNbHre) the lines rest on. Rows use ids 99xx.
 Imports CytaTra.My
 

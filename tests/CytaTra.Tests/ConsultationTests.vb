@@ -1,4 +1,4 @@
-' Issue 11: the consultation lists and dock-worker reports (menu Consultation), on slips 11101-11103.
+' The consultation lists and dock-worker reports (menu Consultation), on slips 11101-11103.
 Imports CytaTra.My
 
 Public Class ConsultationTests

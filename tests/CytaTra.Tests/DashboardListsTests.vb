@@ -1,4 +1,4 @@
-' Issue 13: the dashboard's lists (Transit, Transport, ConsManu, Facturation, Débours), the Compta
+' The dashboard's lists (Transit, Transport, ConsManu, Facturation, Débours), the Compta
 ' tab with its totals and prints, and the cash journal. Rows of their own: year 2013, keys D13/1301.
 Imports CytaTra.My
 Imports System.Reflection
@@ -38,7 +38,7 @@ Public Class DashboardListsTests
         Ui.Sql("INSERT INTO Facture (IDFacture, NoDossier, idTypeFacture, DateFacture, IDClient, IDDevise, IDStatut, mntTotalHT, MntTVA, mntTotalTTC) VALUES " &
                "('F13-1', 'D13-T1', 1301, '2013-03-25', 'D13CL1', 1301, 1, 1000, 180, 1180), ('F13-2', 'D13-T2', 1302, '2013-03-28', 'D13CL2', 1302, 6, 500, 0, 500), " &
                "('F13-3', 'D13-C1', 1301, '2013-04-02', 'D13CL2', 1301, 6, 300, 0, 300)")
-        ' F13-2 has two lines (issue 20).
+        ' F13-2 has two lines.
         Ui.Sql("INSERT INTO Facture_Detail (IDFacture, NoLigne, Designation, PrixUnitaire, Quantite, idUnite, Total) VALUES ('F13-2', 1, 'D13 Fret', 300, 1, 1, 300), ('F13-2', 2, 'D13 Manutention', 100, 2, 1, 200)")
         Ui.Sql("INSERT INTO Dossier_Debours (idPiece, NoDossier, Date, mntDebours, Identifiant, aRefacturer, idTypePiece, dteCreation, dtePaiement) VALUES " &
                "(UUID(), 'D13-T1', '2013-03-11', 500, 1, 'Oui', 1301, '2013-03-11', '2013-03-11'), (UUID(), 'D13-T1', '2013-03-12', 200, 2, 'Non', 1302, '2013-03-12', '2013-03-12'), " &
@@ -248,7 +248,7 @@ Public Class DashboardListsTests
         Assert.Equal(F13_2, shown)
     End Sub
 
-    ' Issue 20: the two-line invoice opens from its dossier's invoice list (frmFactures, opened by
+    ' The two-line invoice opens from its dossier's invoice list (frmFactures, opened by
     ' the transit dossiers' Facture menu) as one row: number, client, date, amount and currency.
     <Fact>
     Public Sub A_two_line_invoice_opens_from_its_dossier_s_invoice_list()

@@ -1,4 +1,4 @@
-' Issue 12: the dashboard's summary (Résumé), key indicators, alerts, parameters and drill-down.
+' The dashboard's summary (Résumé), key indicators, alerts, parameters and drill-down.
 Imports System.Reflection
 Imports CytaTra.My
 

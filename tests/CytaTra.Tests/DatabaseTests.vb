@@ -1,4 +1,4 @@
-' Issue 4: every query of both DataSets' TableAdapters runs on the database through the stand-in
+' Every query of both DataSets' TableAdapters runs on the database through the stand-in
 ' without a database error.
 Imports System.Reflection
 

@@ -1,4 +1,4 @@
-' Issue 8: log in, and the main window with rights per group.
+' Log in, and the main window with rights per group.
 Imports CytaTra.My
 
 Public Class LoginTests

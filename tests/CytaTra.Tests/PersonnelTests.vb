@@ -1,4 +1,4 @@
-' Issue 10: the dock workers, from Structure > QUAREVIO - Personnel (list, then the worker form).
+' The dock workers, from Structure > QUAREVIO - Personnel (list, then the worker form).
 Imports CytaTra.My
 
 Public Class PersonnelTests
