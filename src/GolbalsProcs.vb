@@ -17,14 +17,14 @@ Module GolbalsProcs
 
     Public Function TotalFacture(ByVal numFacture As String) As Long
         Dim cmd As New SqlClient.SqlCommand
-        Dim srr As String
+        Dim strSql As String
         Dim value As Long
         OuvrirConnexion()
         With cmd
             .Connection = Cn
             .CommandType = CommandType.Text
-            srr = "Select sum(Total) From Facture_Detail Where idFacture = @idFacture"
-            .CommandText = srr
+            strSql = "Select sum(Total) From Facture_Detail Where idFacture = @idFacture"
+            .CommandText = strSql
             .Parameters.AddWithValue("@idFacture", If(numFacture, ""))
             If IsDBNull(.ExecuteScalar) Then
                 value = 0
@@ -62,7 +62,7 @@ Module GolbalsProcs
                                   ByVal strWhere As String) As Integer
         Dim cmd As New SqlClient.SqlCommand
         Dim val As Integer
-        Dim srr As String
+        Dim strSql As String
 
         OuvrirConnexion()
 
@@ -70,8 +70,8 @@ Module GolbalsProcs
             .Connection = Cn
             .CommandType = CommandType.Text
 
-            srr = "SELECT MAX(" & strNum & ") FROM " & strTable & " Where " & strWhere
-            .CommandText = srr
+            strSql = "SELECT MAX(" & strNum & ") FROM " & strTable & " Where " & strWhere
+            .CommandText = strSql
             If IsDBNull(.ExecuteScalar) Then
                 val = 0
             Else
@@ -87,7 +87,7 @@ Module GolbalsProcs
     Public Function RechercherValeur(ByVal strTable As String, ByVal strCol As String, _
                                   ByVal strWhere As String) As String
         Dim cmd As New SqlClient.SqlCommand
-        Dim srr As String
+        Dim strSql As String
         Dim Valeur As String
 
         OuvrirConnexion()
@@ -96,8 +96,8 @@ Module GolbalsProcs
             .Connection = Cn
             .CommandType = CommandType.Text
 
-            srr = "SELECT " & strCol & " FROM " & strTable & " Where " & strWhere
-            .CommandText = srr
+            strSql = "SELECT " & strCol & " FROM " & strTable & " Where " & strWhere
+            .CommandText = strSql
             If IsDBNull(.ExecuteScalar) Then
                 Valeur = ""
             Else
@@ -111,7 +111,7 @@ Module GolbalsProcs
     Public Function NumCode(ByVal strTable As String, ByVal strNum As String) As Integer
         Dim cmd As New SqlClient.SqlCommand
         Dim val As Integer
-        Dim srr As String
+        Dim strSql As String
 
         OuvrirConnexion()
 
@@ -119,8 +119,8 @@ Module GolbalsProcs
             .Connection = Cn
             .CommandType = CommandType.Text
 
-            srr = "SELECT MAX(" & strNum & ") FROM " & strTable & ""
-            .CommandText = srr
+            strSql = "SELECT MAX(" & strNum & ") FROM " & strTable & ""
+            .CommandText = strSql
             If IsDBNull(.ExecuteScalar) Then
                 val = 0
             Else
@@ -818,7 +818,7 @@ Module GolbalsProcs
     End Function
 
     Public Function ProchainNum(ByVal strTable As String, ByVal strNum As String, ByVal strWhere As String) As Integer
-        Dim srr As String
+        Dim strSql As String
         Dim cmd As New SqlClient.SqlCommand
 
         OuvrirConnexion()
@@ -826,8 +826,8 @@ Module GolbalsProcs
         cmd.Connection = Cn
         cmd.CommandType = CommandType.Text
 
-        srr = "SELECT MAX(" & strNum & ") FROM " & strTable & " Where " & strWhere
-        cmd.CommandText = srr
+        strSql = "SELECT MAX(" & strNum & ") FROM " & strTable & " Where " & strWhere
+        cmd.CommandText = strSql
         If IsDBNull(cmd.ExecuteScalar) Then
             ProchainNum = 0
         Else
