@@ -42,15 +42,15 @@ Public Class frmDocker_Personnel
 
     Private Sub BindingNavigatorRechercher_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorRechercher.Click
         Try
-            Dim intno As String = InputBox("Numéro Matricule: ", "Recherche par matricule")
-            If intno = "" Then Exit Sub
-            txtNoMatricule.Text = intno
+            Dim matricule As String = InputBox("Numéro Matricule: ", "Recherche par matricule")
+            If matricule = "" Then Exit Sub
+            txtNoMatricule.Text = matricule
 
             ' Pads the entry with leading zeros to four characters, so "42" becomes "0042"; longer
             ' entries pass unchanged.
-            intno = txtNoMatricule.Text.PadLeft(4, "0"c)
+            matricule = txtNoMatricule.Text.PadLeft(4, "0"c)
             Cursor.Current = Cursors.WaitCursor
-            Me.Docker_PersonnelTableAdapter.FillByMatricule(Me.DockerDataSet.docker_Personnel, intno)
+            Me.Docker_PersonnelTableAdapter.FillByMatricule(Me.DockerDataSet.docker_Personnel, matricule)
             Cursor.Current = Cursors.Default
         Catch ex As Exception
             MessageBox.Show(ex.Message)
