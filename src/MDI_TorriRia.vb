@@ -148,7 +148,7 @@ Public Class MDI_TorriRia
     ''' </summary>
     Private Sub mnuOutilsInitialisation()
         Dim objCmd As New SqlClient.SqlCommand
-        Dim intPrivilege As Integer = 0
+        Dim nbModules As Integer = 0
         OuvrirConnexion()
         Try
             'Nbre de record des modules
@@ -156,12 +156,12 @@ Public Class MDI_TorriRia
             objCmd.CommandType = CommandType.Text
             Dim strSQL As String = "SELECT count(*) FROM cmdModule"
             objCmd.CommandText = strSQL
-            intPrivilege = objCmd.ExecuteScalar
+            nbModules = objCmd.ExecuteScalar
             FermerConnexion()
 
             ' cmdModule is filled only when it is empty, which in practice means the first run.
             ' Menus added later are not recorded here once the table has rows.
-            If intPrivilege = 0 Then
+            If nbModules = 0 Then
                 GererMenu()
             End If
         Catch exp As SqlException
