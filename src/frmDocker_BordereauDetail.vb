@@ -96,26 +96,26 @@ Public Class frmDocker_BordereauDetail
     Private Sub txtMatricule_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtMatricule.Validating
         Dim msg, mess As String
         Dim NbHre, MaxHreAuth As Decimal
-        Dim FlagSwing As String
+        Dim indMatin As String
 
         ' Pads to four characters before the lookup, so "42" is checked and saved as "0042".
         ' Longer text is left unchanged.
         txtMatricule.Text = txtMatricule.Text.PadLeft(4, "0"c)
         ' The start time must begin with a two-digit hour, for example "08:00" gives 8. A start
-        ' hour below 20 sends FlagSwing "Oui" to EmpNbHre.
+        ' hour below 20 sends indMatin "Oui" to EmpNbHre.
         If MatriculeValide(txtMatricule.Text) Then
             ' Contrôle du nombre d'heures consécutives
             Select Case CInt(txtHrDebut.Text.Substring(0, 2))
                 Case Is < 20
-                    FlagSwing = "Oui"
+                    indMatin = "Oui"
                 Case Else
-                    FlagSwing = "Non"
+                    indMatin = "Non"
             End Select
 
             'Vérifier le nombre d'heures admises au maximum consécutives
             MaxHreAuth = ValParam("DOCKER_HMAX_J")
 
-            NbHre = EmpNbHre(txtMatricule.Text, dteBordereau.Value, FlagSwing)
+            NbHre = EmpNbHre(txtMatricule.Text, dteBordereau.Value, indMatin)
 
             ' The limit is inclusive, and this only warns. e.Cancel is not set, so the line can
             ' still be saved.
