@@ -21,7 +21,7 @@ Public Class frmAffDossierTransit
     End Sub
 
 
-    Private Sub DataGridView2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvFactures.CellContentClick
+    Private Sub dgvFactures_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvFactures.CellContentClick
 
     End Sub
 

@@ -317,7 +317,7 @@ Partial Public Class frmDocker_Bordereau
         ModifierPersonnel()
     End Sub
 
-    Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnPersonnelActu.Click
+    Private Sub bnPersonnelActu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnPersonnelActu.Click
 
         Docker_BordereauDetailTableAdapter.FillByNoBordereau(DockerDataSet1.docker_BordereauDetail, txtNoBordereau.Text)
 

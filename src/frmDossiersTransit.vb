@@ -52,7 +52,7 @@ Public Class frmDossiersTransit
         frmAffDossierTransit.ShowDialog()
     End Sub
 
-    Private Sub dgvDossiersTransit_CellContentDoubleClick(ByVal sender As Object,  _
+    Private Sub dgvDossiersTransit_CellDoubleClick(ByVal sender As Object,  _
         ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles  _
         dgvDossiersTransit.CellDoubleClick
         ' Uses the current row's first column, not e.RowIndex, as the menu handlers do.

@@ -5,7 +5,7 @@ Public Class frmFactures
         Me.FactureTableAdapter.FillByDossier(Me.DbfentelinDataSet.Facture, vpFiltreNoDossier)
     End Sub
 
-    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvFactures.CellContentClick
+    Private Sub dgvFactures_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvFactures.CellContentClick
         ' Cells(1) is idFacture by designer column order; user drag-reordering leaves this index
         ' unchanged.
         vpNofacture = CStr(dgvFactures.Rows(dgvFactures.CurrentCell.RowIndex).Cells(1).Value)

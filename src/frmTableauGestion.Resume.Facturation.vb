@@ -118,7 +118,7 @@ Partial Public Class frmTableauGestion
         AppliquerFiltreTransport()
     End Sub
 
-    Private Sub FiltreTypeTransport_CheckedChanged(sender As Object, e As EventArgs) Handles FiltreTypeResumeT.CheckedChanged
+    Private Sub FiltreTypeResumeT_CheckedChanged(sender As Object, e As EventArgs) Handles FiltreTypeResumeT.CheckedChanged
         AppliquerFiltreTransport()
     End Sub
 
