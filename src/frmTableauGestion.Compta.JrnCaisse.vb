@@ -25,11 +25,11 @@ Partial Public Class frmTableauGestion
         dteFin = Me.dteFin.Value
         'parametres reports
         Dim vRap As LocalReport = frmImpression.ReportViewer1.LocalReport
-        Dim vRepFera As String = "rpt_Compta_lstDossiers.rdlc"
+        Dim nomFichierRpt As String = "rpt_Compta_lstDossiers.rdlc"
         ' The report folder comes from the REP_RAPPORTS parameter; the .rdlc file must exist there
         ' under this exact name.
         Dim vPath As String = GolbalsProcs.ValParam("REP_RAPPORTS")
-        Dim NomEtatAvecRepertoire As String = Path.Combine(vPath, vRepFera)
+        Dim NomEtatAvecRepertoire As String = Path.Combine(vPath, nomFichierRpt)
         vRap.ReportPath = NomEtatAvecRepertoire
         ' frmImpression is reused for every print, so the data sources are cleared before this
         ' run's table is added; otherwise a previous report's table would stay attached.
@@ -249,9 +249,9 @@ Partial Public Class frmTableauGestion
 
         'parametres report
         Dim vRap As LocalReport = frmImpression.ReportViewer1.LocalReport
-        Dim vRepFera As String = "rpt_Compta_lstFactures.rdlc"
+        Dim nomFichierRpt As String = "rpt_Compta_lstFactures.rdlc"
         Dim vPath As String = GolbalsProcs.ValParam("REP_RAPPORTS")
-        Dim NomEtatAvecRepertoire As String = Path.Combine(vPath, vRepFera)
+        Dim NomEtatAvecRepertoire As String = Path.Combine(vPath, nomFichierRpt)
         vRap.ReportPath = NomEtatAvecRepertoire
         vRap.DataSources.Clear()
         vRap = Nothing
@@ -379,9 +379,9 @@ Partial Public Class frmTableauGestion
         dteFin = Me.dteFinJrn.Value
         'parametres report
         Dim vRap As LocalReport = frmImpression.ReportViewer1.LocalReport
-        Dim vRepFera As String = "rpt_Compta_JournalCaisse.rdlc"
+        Dim nomFichierRpt As String = "rpt_Compta_JournalCaisse.rdlc"
         Dim vPath As String = GolbalsProcs.ValParam("REP_RAPPORTS")
-        Dim NomEtatAvecRepertoire As String = Path.Combine(vPath, vRepFera)
+        Dim NomEtatAvecRepertoire As String = Path.Combine(vPath, nomFichierRpt)
         vRap.ReportPath = NomEtatAvecRepertoire
         vRap.DataSources.Clear()
         vRap = Nothing

@@ -13,14 +13,14 @@ Partial Public Class frmTableauGestion
         Dim DosTransAnnul, EntraiTransAnnul As Integer
         Dim NewDosTrans, EntraiTraitTrans As Integer
         Dim FactPayed As Integer
-        Dim typemp, staTmp As Integer
+        Dim typTmp, staTmp As Integer
         Dim cmd As New SqlClient.SqlCommand
 
         ' gestion des paramètres non spécifié => par défaut sont tous
         If IsNothing(Type) Then
-            typemp = 0
+            typTmp = 0
         Else
-            typemp = Type
+            typTmp = Type
         End If
 
         If IsNothing(Statut) Then
