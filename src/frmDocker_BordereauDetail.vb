@@ -67,9 +67,7 @@ Public Class frmDocker_BordereauDetail
             ' A sequence number is given only to new lines. It is numbered within this bordereau
             ' and set before EndEdit so the bound row receives it.
             If txtSeq.Text = "" Then
-                Dim Seq As Integer
-                Seq = ProchainNum("docker_BordereauDetail", "NoSequence", "idBordereau=" & txtNoBordereau.Text)
-                txtSeq.Text = Seq
+                txtSeq.Text = ProchainNum("docker_BordereauDetail", "NoSequence", "idBordereau=" & txtNoBordereau.Text)
             End If
             ' Validate pushes pending text into the binding, and EndEdit commits the row. Both
             ' must run before Update, or the last edit is not written.

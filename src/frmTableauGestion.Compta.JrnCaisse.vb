@@ -168,9 +168,7 @@ Partial Public Class frmTableauGestion
     End Sub
 
     Private Sub BindingNavigatorBtnRechDos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorBtnRechDos.Click
-        Dim vNoDossier As String = ""
-        vNoDossier = Me.BindingNavigatorRechDos.Text
-        RechercherDossier(vNoDossier)
+        RechercherDossier(Me.BindingNavigatorRechDos.Text)
     End Sub
     Private Sub RechercherDossier(ByVal NoDossier As String)
         Cursor.Current = Cursors.WaitCursor
@@ -190,12 +188,7 @@ Partial Public Class frmTableauGestion
 
     End Sub
     Private Sub BindingNavigatorBtnRechFact_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorBtnRechFact.Click
-
-        Dim vNoFacture As String = ""
-        Dim vNoDossier As String = ""
-
-        vNoFacture = Me.BindingNavigatorRechFact.Text
-        RechercherFacture(vNoFacture)
+        RechercherFacture(Me.BindingNavigatorRechFact.Text)
     End Sub
     Private Sub RechercherFacture(ByVal NoFacture As String)
         Dim vNoDossier As String = ""
@@ -329,19 +322,15 @@ Partial Public Class frmTableauGestion
 
     Private Sub BindingNavigatorRechDos_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BindingNavigatorRechDos.KeyDown
         If e.KeyCode = Keys.Enter Then
-            Dim vNoDossier As String = ""
             ' Only the Enter key path trims the dossier number; the button and the invoice search
             ' pass the text as typed.
-            vNoDossier = Me.BindingNavigatorRechDos.Text.Trim
-            RechercherDossier(vNoDossier)
+            RechercherDossier(Me.BindingNavigatorRechDos.Text.Trim)
         End If
     End Sub
 
     Private Sub BindingNavigatorRechFact_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BindingNavigatorRechFact.KeyDown
         If e.KeyCode = Keys.Enter Then
-            Dim vNoFacture As String = ""
-            vNoFacture = Me.BindingNavigatorRechFact.Text
-            RechercherFacture(vNoFacture)
+            RechercherFacture(Me.BindingNavigatorRechFact.Text)
         End If
 
     End Sub
