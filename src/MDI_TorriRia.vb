@@ -20,9 +20,8 @@ Public Class MDI_TorriRia
     Private Sub MDI_TorriRia_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim rep As Integer = 0
         rep = MessageBox.Show("Voulez-vous vraiment quitter cette application ?", "Quitter l'application", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-        ' 6 is the value of DialogResult.Yes. End stops the process at once, so no further closing
-        ' events run for any open form.
-        If rep = 6 Then
+        ' End stops the process at once, so no further closing events run for any open form.
+        If rep = System.Windows.Forms.DialogResult.Yes Then
             End
         Else
             ' Any answer other than Yes keeps the main window open.
