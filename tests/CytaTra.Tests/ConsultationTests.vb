@@ -6,7 +6,7 @@ Public Class ConsultationTests
     Implements IDisposable
 
     Private Failure As Exception
-    Private Shared ReadOnly Mars As New Date(2003, 2, 1), FinMars As New Date(2003, 2, 28)
+    Private Shared ReadOnly DebutFevrier As New Date(2003, 2, 1), FinFevrier As New Date(2003, 2, 28)
 
     Public Sub New()
         For Each t In {"docker_BordereauDetail", "docker_Bordereau"}
@@ -155,7 +155,7 @@ Public Class ConsultationTests
                     Dim imp = DirectCast(f, frmImpListeBordereaux)
                     imp.txtNoDossier.Text = "DC11-A"
                     imp.dteDebut.Value = New Date(2003, 2, 15) : imp.dteDebut.Checked = True
-                    imp.dteFin.Value = FinMars : imp.dteFin.Checked = True
+                    imp.dteFin.Value = FinFevrier : imp.dteFin.Checked = True
                     imp.btnAfficher.PerformClick()
                     imp.btnFermer.PerformClick()
                 ElseIf TypeOf f Is frmImpression Then
@@ -204,7 +204,7 @@ Public Class ConsultationTests
             Sub(f)
                 If TypeOf f Is frmImpEtatSalaire Then
                     Dim etat = DirectCast(f, frmImpEtatSalaire)
-                    etat.dteDebut.Value = Mars : etat.dteFin.Value = FinMars
+                    etat.dteDebut.Value = DebutFevrier : etat.dteFin.Value = FinFevrier
                     etat.cbNavire.SelectedValue = 1101
                     etat.rbTous.Checked = True
                     etat.btnAfficher.PerformClick()
@@ -291,7 +291,7 @@ Public Class ConsultationTests
         Assert.Contains("Periode = NULL", s.Parameters)
         Assert.Contains("dteDebut = " & Environment.NewLine, s.Parameters & Environment.NewLine)
         imp.txtNoDossier.Text = ""
-        imp.dteDebut.Value = Mars : imp.dteFin.Value = FinMars
+        imp.dteDebut.Value = DebutFevrier : imp.dteFin.Value = FinFevrier
         imp.dteDebut.Checked = True
         s = Print(imp.btnAfficher)
         Assert.Equal("11101,11102", Ids(s.Rows))
@@ -320,7 +320,7 @@ Public Class ConsultationTests
         rech.btnAfficher.PerformClick()
         Assert.Equal("11101C112,11103C112", got())
         Assert.True(lst.btnImporterExcel.Visible)
-        rech.dteDebut.Value = Mars : rech.dteFin.Value = New Date(2003, 3, 31)
+        rech.dteDebut.Value = DebutFevrier : rech.dteFin.Value = New Date(2003, 3, 31)
         rech.dteDebut.Checked = True : rech.dteFin.Checked = True
         rech.btnAfficher.PerformClick()
         Assert.Equal("11101C112,11103C112", got())
@@ -343,7 +343,7 @@ Public Class ConsultationTests
         etat.Show()
         ' The ship shown at the start is the one selected.
         Assert.Equal(etat.cbNavire.Text, etat.DockerDataSet.Tables("navires").Select("idNav = " & CInt(etat.cbNavire.SelectedValue))(0)("LibNav"))
-        etat.dteDebut.Value = Mars : etat.dteFin.Value = New Date(2003, 3, 31)
+        etat.dteDebut.Value = DebutFevrier : etat.dteFin.Value = New Date(2003, 3, 31)
         etat.txtNoDossier.Text = "DC11-A" : etat.rbPermanent.Checked = True
         Dim s = Print(etat.btnAfficher)
         Assert.Equal("C111=20200", Totals(s.Rows))
