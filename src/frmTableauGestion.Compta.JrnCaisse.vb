@@ -9,7 +9,7 @@ Partial Public Class frmTableauGestion
         ' Printing fills its own dataset, so the rows loaded for the report do not replace what
         ' the on-screen grids show from DbfentelinDataSet.
         Dim dsImpression As New dbfentelinDataSet
-        Dim taMaj As New dbFentelinDataSetTableAdapters.vue_DossiersClientsTableAdapter
+        Dim taMaj As New dbfentelinDataSetTableAdapters.vue_DossiersClientsTableAdapter
         Dim rptDataSource As New ReportDataSource
 
         Dim dteDeb As Date
@@ -222,7 +222,7 @@ Partial Public Class frmTableauGestion
     Private Sub BindingNavigatorImpFactures_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorImpFactures.Click
 
         Dim dsImpression As New dbfentelinDataSet
-        Dim taMaj As New dbFentelinDataSetTableAdapters.vue_FacturesClientsTableAdapter
+        Dim taMaj As New dbfentelinDataSetTableAdapters.vue_FacturesClientsTableAdapter
         Dim rptDataSource As New ReportDataSource
 
         Dim dteDeb As Date
@@ -348,7 +348,7 @@ Partial Public Class frmTableauGestion
 
     Private Sub tsbtnImpJrn_Click(sender As Object, e As EventArgs) Handles tsbtnImpJrn.Click
         Dim dsImpression As New dbfentelinDataSet
-        Dim taMaj As New dbFentelinDataSetTableAdapters.caVue_CaisseJournalTransTableAdapter
+        Dim taMaj As New dbfentelinDataSetTableAdapters.caVue_CaisseJournalTransTableAdapter
         Dim rptDataSource As New ReportDataSource
 
         Dim dteDeb As Date
