@@ -13,10 +13,15 @@ Public Class frmRechercheBordereau
 
     Private Sub btnAfficher_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAfficher.Click
         Cursor.Current = Cursors.WaitCursor
-        ' A slip number takes priority, so the file number and dates are then ignored. CInt throws
-        ' if the text is not numeric.
+        ' A slip number takes priority, so the file number and dates are then ignored. A text that
+        ' is not a whole number leaves the list as it is.
         If Not txtNoBordereau.Text = "" Then
-            frmLstBordereau.Vue_docker_bordereauTableAdapter.FillByBordereau(frmLstBordereau.DockerDataSet.vue_docker_bordereau, CInt(Me.txtNoBordereau.Text))
+            Dim noBordereau As Integer
+            If Not Integer.TryParse(txtNoBordereau.Text, noBordereau) Then
+                Cursor.Current = Cursors.Default
+                Exit Sub
+            End If
+            frmLstBordereau.Vue_docker_bordereauTableAdapter.FillByBordereau(frmLstBordereau.DockerDataSet.vue_docker_bordereau, noBordereau)
         Else
             If Not txtNoDossier.Text = "" Then
                 ' Ticking either picker selects the period query, and an unchecked picker still

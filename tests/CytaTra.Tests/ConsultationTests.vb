@@ -266,6 +266,10 @@ Public Class ConsultationTests
         rech.txtNoBordereau.Text = "11103" : rech.txtNoDossier.Text = "DC11-A"
         rech.btnAfficher.PerformClick()
         Assert.Equal("11103", Ids(t))
+        ' A number mistyped ("11a") leaves the list as it is.
+        rech.txtNoBordereau.Text = "11a"
+        rech.btnAfficher.PerformClick()
+        Assert.Equal("11103", Ids(t))
         rech.txtNoBordereau.Text = ""
         ' A period from the day of 11102 to the day of 11103, at the time of day the pickers keep.
         rech.dteDebut.Value = New Date(2003, 2, 20, 14, 35, 0) : rech.dteFin.Value = New Date(2003, 3, 5, 14, 35, 0)
