@@ -74,6 +74,8 @@ Partial Public Class frmTableauGestion
     End Sub
 
     Private Sub dgvTransitType_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvTransitType.CellDoubleClick
+        ' The menu of an empty grid comes here with no current cell.
+        If dgvTransitType.CurrentCell Is Nothing Then Exit Sub
         vpFiltreTypeDossier = dgvTransitType.Rows(dgvTransitType.CurrentCell.RowIndex).Cells(0).Value
         ' Reset to 0 so a status left by an earlier click on the status grid does not carry over
         ' into this type-only selection.
@@ -165,6 +167,8 @@ Partial Public Class frmTableauGestion
             dgvTransitType_CellDoubleClick(sender, Nothing)
             Exit Sub
         End If
+        ' An empty grid has no current cell: the menu then does nothing.
+        If dgvTransitTypeStatut.CurrentCell Is Nothing Then Exit Sub
         vpFiltreTypeDossier = dgvTransitTypeStatut.Rows(dgvTransitTypeStatut.CurrentCell.RowIndex).Cells(0).Value
         vpFiltreStatutDossier = dgvTransitTypeStatut.Rows(dgvTransitTypeStatut.CurrentCell.RowIndex).Cells(3).Value
 
@@ -188,6 +192,8 @@ Partial Public Class frmTableauGestion
     End Sub
 
     Private Sub dgvTransportType_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvTransportType.CellDoubleClick
+        ' The menu of an empty grid comes here with no current cell.
+        If dgvTransportType.CurrentCell Is Nothing Then Exit Sub
         vpFiltreTypeDossier = dgvTransportType.Rows(dgvTransportType.CurrentCell.RowIndex).Cells(0).Value
         ' Status is cleared here for the same reason as on the transit type grid.
         vpFiltreStatutDossier = 0

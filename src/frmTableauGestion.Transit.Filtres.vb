@@ -210,6 +210,8 @@ Partial Public Class frmTableauGestion
             dgvTransportType_CellDoubleClick(sender, Nothing)
             Exit Sub
         End If
+        ' An empty grid has no current cell: the menu then does nothing.
+        If dgvTransportTypeStatut.CurrentCell Is Nothing Then Exit Sub
         vpFiltreTypeDossier = dgvTransportTypeStatut.Rows.Item(dgvTransportTypeStatut.CurrentCell.RowIndex).Cells.Item(0).Value
         vpFiltreStatutDossier = dgvTransportTypeStatut.Rows.Item(dgvTransportTypeStatut.CurrentCell.RowIndex).Cells.Item(3).Value
         If FiltreAnneeResumeT.Checked Then
