@@ -268,7 +268,12 @@ Partial Public Class frmTableauGestion
         Cursor.Current = Cursors.WaitCursor
         ' All controls are removed and rebuilt from the designer layout, then Load runs again.
         ' This empties every box, but it also resets the invoice filter checkboxes and combos to
-        ' their initial state.
+        ' their initial state. The old controls and components (the timer among them) are
+        ' disposed, so that each refresh does not leave their window handles behind.
+        For Each ancien As Control In Me.Controls.Cast(Of Control)().ToArray()
+            ancien.Dispose()
+        Next
+        components.Dispose()
         Me.Controls.Clear()
         ' A new binding context, so that the rebuilt lists and grids bind to their new sources.
         Me.BindingContext = Nothing
