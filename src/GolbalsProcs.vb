@@ -46,6 +46,8 @@ Module GolbalsProcs
             Cn.Open()
         Catch ex As SqlException
             MessageBox.Show(ex.Message)
+            ' The caller stops here rather than running its commands on a closed connection.
+            Throw
         End Try
     End Sub
 

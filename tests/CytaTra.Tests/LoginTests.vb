@@ -72,6 +72,21 @@ Public Class LoginTests
     End Sub
 
     <Fact>
+    Public Sub A_server_that_does_not_answer_stops_the_login_at_its_connection()
+        Dim programme = MySettings.Default.dbfentelinConnectionString
+        Dim injoignable As New System.Data.SqlClient.SqlConnectionStringBuilder(programme) With {.DataSource = "127.0.0.1,1", .ConnectTimeout = 2}
+        MySettings.Default("dbfentelinConnectionString") = injoignable.ConnectionString
+        Try
+            ' The server's error is shown, then it stops the login: no command runs on a closed connection.
+            Assert.Throws(Of System.Data.SqlClient.SqlException)(Sub() LogIn("dga", "dga"))
+        Finally
+            MySettings.Default("dbfentelinConnectionString") = programme
+        End Try
+        Assert.NotEqual("", Messages.Single())
+        Assert.False(MyProject.Forms.MDI_TorriRia.Visible)
+    End Sub
+
+    <Fact>
     Public Sub Quitter_asks_and_Non_keeps_the_main_window()
         LogIn("dga", "dga")
         Dim mdi = MyProject.Forms.MDI_TorriRia
