@@ -153,8 +153,11 @@ Public Class DashboardTests
         Assert.Equal("2", CStr(Cell(f.dgvTransitTypeStatut, 4, 0, 9121, 3, 1)))
         Transit("Z12-T6", 1, New Date(Annee, 3, 25), "Non")
         f.tcTBG.SelectedIndex = 0
+        Dim ancien = f.tcTBG
         f.btnActualiser.PerformClick()
         Ui.Pump(100)
+        ' The replaced controls are disposed, not left behind with their window handles.
+        Assert.True(ancien.IsDisposed)
         ' The screen is rebuilt on the current month; back to March 1997 on the new controls.
         f.cbAnneeResume.SelectedValue = Annee
         f.cbMoisResume.SelectedValue = 3
@@ -327,6 +330,14 @@ Public Class DashboardTests
         Ui.Answering(answer, Sub() DoubleClick(f.dgvTransportType, RowOf(f.dgvTransportType, 0, 9122), 2))
         Ui.Answering(answer, Sub() RightClick(f.dgvTransportType, RowOf(f.dgvTransportType, 0, 9122), 1, f.AfficherLesDossiersToolStripMenuItem1))
         Assert.Equal({"Z12-T3", "Z12-T1,Z12-T2,Z12-T3", "Z12-T1,Z12-T2,Z12-T3", "Z12-R2", "Z12-R1", "Z12-R1,Z12-R2", "Z12-R1,Z12-R2"}, lists.ToArray())
+        ' In a month without dossiers the four grids are empty, and their menu opens no list.
+        f.cbMoisResume.SelectedValue = 8 : f.cbMoisResumeT.SelectedValue = 8
+        For Each g In {f.dgvTransitTypeStatut, f.dgvTransitType, f.dgvTransportTypeStatut, f.dgvTransportType}
+            Assert.Equal(0, g.RowCount)
+            g.ContextMenuStrip.Show(g, New Drawing.Point(5, g.Height - 5))
+            Ui.Answering(answer, Sub() g.ContextMenuStrip.Items(0).PerformClick())
+        Next
+        Assert.Equal(7, lists.Count)
     End Sub
 
     <Fact>
